@@ -1,0 +1,4 @@
+' Placeholder so the program builds; the form itself is still to be written.
+Public Class frmAutoSchedule
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,43 @@
+Imports System.Threading
+
+<TestFixture, Apartment(ApartmentState.STA)>
+Public Class StartTests
+
+    <TearDown>
+    Public Sub Done()
+        StopProgram()
+    End Sub
+
+    <Test>
+    Public Sub StartOpensTheWelcomeScreenAndLogsTheStart()
+        StartProgram()
+        Assert.That(Main.MainMenu.Enabled, [Is].True)
+        Assert.That(Global.ClubRaffle.My.MyProject.Forms.frmAnnimation.Visible, [Is].True)
+        Dim log = File.ReadAllText(Main.auditlog)
+        StringAssert.Contains("Started at", log)
+    End Sub
+
+    <Test>
+    Public Sub FirstStartRegistersAndSetsTheFreeLicence()
+        Dim key = "HKEY_LOCAL_MACHINE\Software\TelveTro\Club Raffle V3"
+        My.Computer.Registry.SetValue(key, "key", "")
+        Dim registered = False
+        StartProgram(Sub(f)
+                             If TypeOf f Is ClubRaffle.frmRegister Then
+                                 Dim reg = CType(f, ClubRaffle.frmRegister)
+                                 reg.txtFName.Text = "Ada"
+                                 reg.txtLName.Text = "Lovelace"
+                                 reg.btnRegister.PerformClick()
+                                 registered = True
+                             Else
+                                 f.Close()
+                             End If
+                         End Sub)
+        Assert.That(registered, [Is].True)
+        Assert.That(Messages.Any(Function(m) m.Contains("quick tour")), [Is].True)
+        Assert.That(My.Computer.Registry.GetValue(key, "fname", Nothing), [Is].EqualTo("Ada"))
+        Assert.That(My.Computer.Registry.GetValue(key, "key", Nothing), [Is].EqualTo("FREE"))
+        Assert.That(Main.RegisterMenu.Text, [Is].EqualTo("Professional Upgrade"))
+    End Sub
+
+End Class
