@@ -301,7 +301,8 @@ Partial Public Class ClubRaffleMain
         Next
         frmAnnimation.annimation1.Dock = DockStyle.Fill
         ' Image 0 is an optional background and is not counted as a frame.
-        If My.Computer.FileSystem.FileExists(localDirectory & "0" & imageType) Then frmAnnimation.BackgroundImage = Image.FromFile(localDirectory & "0" & imageType)
+        ' Images are read through the file system, as Image.FromFile takes no backslash paths under Mono.
+        If My.Computer.FileSystem.FileExists(localDirectory & "0" & imageType) Then frmAnnimation.BackgroundImage = Image.FromStream(New MemoryStream(File.ReadAllBytes(localDirectory & "0" & imageType)))
         If Not annimationOFF Then frmAnnimation.annimation1.Load(localDirectory & "1" & imageType)
 
         Dim tempPic As PictureBox
@@ -313,7 +314,7 @@ Partial Public Class ClubRaffleMain
             tempPic.Dock = DockStyle.Fill
             tempPic.BackColor = Color.Transparent
             tempPic.Visible = False
-            tempPic.Image = Image.FromFile(localDirectory & q & imageType)
+            tempPic.Load(localDirectory & q & imageType)
             tempPic.SizeMode = PictureBoxSizeMode.StretchImage
             frmAnnimation.Controls.Add(tempPic)
         Next

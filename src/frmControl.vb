@@ -1,6 +1,25 @@
-' Placeholder so the program builds; the form itself is still to be written.
+''' <summary>
+''' The pause dialog. Modal after each winner: GO (or DONE) lets the draw go on, Re-Draw puts the
+''' last winner back and draws the prize again. Modeless after a key paused the draw: GO lets
+''' the paused frames go on.
+''' </summary>
 Public Class frmControl
-    Inherits System.Windows.Forms.Form
-    Friend WithEvents Button1 As New System.Windows.Forms.Button
-    Friend WithEvents Button2 As New System.Windows.Forms.Button
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If Not Me.Modal Then
+            If ClubRaffleMain.pauseTheDraw Then
+                ' FrameTimer has not reached its next frame yet, so nothing has stopped.
+                ClubRaffleMain.pauseTheDraw = False
+            ElseIf Not frmAnnimation.AnnimationTimer.Enabled Then
+                frmAnnimation.FrameTimer.Enabled = True
+            End If
+        End If
+        Me.Close()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ClubRaffleMain.reDrawTicket = True
+        Me.Close()
+    End Sub
+
 End Class
