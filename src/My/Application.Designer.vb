@@ -20,6 +20,8 @@ Namespace My
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.ClubRaffle.ClubRaffleMain
+            ' Under Mono a maximized form still has its designer size when Load lays out the screen.
+            Me.MainForm.Size = Global.System.Windows.Forms.Screen.PrimaryScreen.Bounds.Size
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
