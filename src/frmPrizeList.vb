@@ -265,6 +265,7 @@ Public Class frmPrizeList
         End Select
         My.Settings.Save()
         frmProgress.Dispose()
+        Close() ' under Mono only Close gives the other windows back their input
         Dispose()
     End Sub
 
@@ -272,6 +273,7 @@ Public Class frmPrizeList
     ''' Closes without writing anything. Edits reach the settings only through Save.
     ''' </summary>
     Private Sub CancelPrizeList_Click(sender As Object, e As EventArgs) Handles CancelPrizeList.Click
+        Close() ' under Mono only Close gives the other windows back their input
         Dispose()
     End Sub
 
@@ -408,6 +410,7 @@ Public Class frmPrizeList
         ' "RafflePrizeListMenu3". It is reset only when it points at the list being erased.
         If My.Settings.rafflePrizeChecked = "Raffle" & PrizeListSet.Text Then My.Settings.rafflePrizeChecked = "Empty"
         My.Settings.Save()
+        Close() ' under Mono only Close gives the other windows back their input
         Dispose()
     End Sub
 End Class

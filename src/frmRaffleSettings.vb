@@ -3,6 +3,7 @@ Public Class frmRaffleSettings
 
     Private Sub CancelTextList_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CancelTextList.Click
         ' Closes without saving; the settings keep their previous values.
+        Close() ' under Mono only Close gives the other windows back their input
         Dispose()
     End Sub
 
@@ -271,6 +272,7 @@ Public Class frmRaffleSettings
         ' The progress form is closed before any error message box is shown.
         frmProgress.Dispose()
         If passedValidation Then
+            Close() ' under Mono only Close gives the other windows back their input
             Dispose()
         Else
             MsgBox(errMsg, MsgBoxStyle.OkOnly, errMsgType)

@@ -10,6 +10,7 @@ Public Class frmReport
     Dim prtLineStart As Integer
 
     Private Sub CancelTextList_Click(sender As Object, e As EventArgs) Handles CancelTextList.Click
+        MyBase.Close() ' under Mono only Close gives the other windows back their input
         MyBase.Dispose()
     End Sub
 

@@ -11,6 +11,7 @@ Public Class frmReverseSettings
 
     Private Sub CancelTextList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelTextList.Click
         ' This closes the form without writing anything to My.Settings.
+        Me.Close() ' under Mono only Close gives the other windows back their input
         Me.Dispose()
     End Sub
 
@@ -526,6 +527,7 @@ Public Class frmReverseSettings
         My.Settings.Save()
         frmProgress.Dispose()
         If passedValidation Then 'passed validation then shut the form
+            Me.Close() ' under Mono only Close gives the other windows back their input
             Me.Dispose()
         Else 'did not pass validation so show the error message
             MsgBox(errMsg, MsgBoxStyle.OkOnly, errMsgType)

@@ -35,6 +35,7 @@ Public Class frmScreenSaverSettings
     ''' Closing here writes nothing, so saved settings stay as they were.
     ''' </summary>
     Private Sub WelcomeSettingsCancel_Click(sender As Object, e As EventArgs) Handles ScreenSaverSettingsCancel.Click
+        Me.Close() ' under Mono only Close gives the other windows back their input
         Me.Dispose()
     End Sub
 
@@ -88,6 +89,7 @@ Public Class frmScreenSaverSettings
         End If
         My.Settings.scrnSaverTimer = NumericUpDown1.Value
         My.Settings.Save()
+        Me.Close() ' under Mono only Close gives the other windows back their input
         Me.Dispose()
     End Sub
 End Class

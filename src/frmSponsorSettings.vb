@@ -3,6 +3,7 @@ Public Class frmSponsorSettings
     ' Cancel button
     Private Sub CancelTextList_Click(sender As Object, e As EventArgs) Handles AdvertisingPanelCancel.Click
         ' Nothing reaches My.Settings before Save, so closing here discards every edit.
+        Me.Close() ' under Mono only Close gives the other windows back their input
         Me.Dispose()
     End Sub
 
@@ -84,6 +85,7 @@ Public Class frmSponsorSettings
         ' The progress window stays up until this write returns.
         My.Settings.Save()
         frmProgress.Dispose()
+        Me.Close() ' under Mono only Close gives the other windows back their input
         Me.Dispose()
     End Sub
 

@@ -6,6 +6,7 @@ Public Class frmTour
     Dim infoStep As Integer = 0
 
     Private Sub tourCancel_Click(sender As Object, e As EventArgs) Handles tourCancel.Click
+        MyBase.Close() ' under Mono only Close gives the other windows back their input
         MyBase.Dispose()
     End Sub
 
@@ -95,6 +96,7 @@ Public Class frmTour
                 tourNext.Visible = False
                 tourCancel.Location = tourNext.Location
             Case 13
+                MyBase.Close() ' under Mono only Close gives the other windows back their input
                 MyBase.Dispose()
         End Select
     End Sub

@@ -5,6 +5,7 @@ Imports System.Text
 Public Class frmVersionInfo
 
     Private Sub WelcomeSettingsSave_Click(sender As System.Object, e As System.EventArgs) Handles WelcomeSettingsSave.Click
+        Me.Close() ' under Mono only Close gives the other windows back their input
         Me.Dispose()
     End Sub
 

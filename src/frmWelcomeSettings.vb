@@ -17,6 +17,7 @@ Public Class frmWelcomeSettings
     End Sub
 
     Private Sub WelcomeSettingsCancel_Click(sender As Object, e As EventArgs) Handles WelcomeSettingsCancel.Click
+        Me.Close() ' under Mono only Close gives the other windows back their input
         Me.Dispose()
     End Sub
 
@@ -56,6 +57,7 @@ Public Class frmWelcomeSettings
             End If
             My.Settings.Save()
         End If
+        Me.Close() ' under Mono only Close gives the other windows back their input
         Me.Dispose()
     End Sub
 

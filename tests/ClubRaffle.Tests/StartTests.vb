@@ -40,4 +40,13 @@ Public Class StartTests
         Assert.That(Main.RegisterMenu.Text, [Is].EqualTo("Professional Upgrade"))
     End Sub
 
+    <Test>
+    Public Sub MainWindowTakesInputAgainAfterADialogDisposesItself()
+        StartProgram(Sub(f)
+                         If TypeOf f Is ClubRaffle.frmTour Then CType(f, ClubRaffle.frmTour).tourCancel.PerformClick() Else f.Close()
+                     End Sub)
+        Main.GettingStartedToolStripMenuItem.PerformClick()
+        Assert.That(Main.Enabled, [Is].True)
+    End Sub
+
 End Class
