@@ -49,4 +49,15 @@ Public Class StartTests
         Assert.That(Main.Enabled, [Is].True)
     End Sub
 
+    <Test>
+    Public Sub MinimiseThenExitLogsTheExit()
+        StartProgram()
+        Main.MinimiseToolStripMenuItem.PerformClick()
+        Pump(500)
+        Assert.That(Main.WindowState, [Is].EqualTo(FormWindowState.Minimized))
+        Dim log = Main.auditlog
+        Main.ExitMenu.PerformClick()
+        StringAssert.Contains("Exited at", File.ReadAllText(log))
+    End Sub
+
 End Class

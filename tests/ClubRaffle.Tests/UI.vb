@@ -56,6 +56,7 @@ Friend Module UI
         If Watcher Is Nothing Then
             Watcher = New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
         End If
+        Main.Size = Screen.PrimaryScreen.Bounds.Size ' as My.Application's start does
         Main.Show()
         Assert.That(WaitFor(Function() Not Main.WaitForSplash.Enabled, 20000), "the welcome screen did not open")
     End Sub
