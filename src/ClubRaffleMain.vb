@@ -295,7 +295,8 @@ Partial Public Class ClubRaffleMain
         ' and this handler does not restore it.
         Me.Size = New Size(screenWidth, 1)
         Me.BackColor = Color.Black
-        System.Diagnostics.Process.Start(strAppURL)
+        ' Pages open through xdg-open: Mono's Process.Start(url) never reaches a browser.
+        System.Diagnostics.Process.Start("xdg-open", strAppURL)
     End Sub
     Private Sub autoRaf1Menu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles autoRaf1Menu.Click
         ' autoMenuRun must be set before ShowDialog so the schedule dialog can see which schedule
@@ -342,7 +343,8 @@ Partial Public Class ClubRaffleMain
         ' and manage the log files. So let's display the logs in notepad so they can view them
         Dim LogLocation As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Club Raffle\audit.log"
         If File.Exists(LogLocation) Then
-            Process.Start("Notepad.Exe", LogLocation)
+            ' Quoted, so that Mono hands on the path whole, with its space and backslashes.
+            Process.Start("Notepad.Exe", """" & LogLocation & """")
         Else
             MsgBox("Audit log file is missing or corrupt.", , "Audit File Error")
         End If
@@ -356,14 +358,14 @@ Partial Public Class ClubRaffleMain
         strAppURL = "http://www.raffle-vendor.example/crbuy.html"
         Me.Size = New Size(screenWidth, 1)
         Me.BackColor = Color.Black
-        System.Diagnostics.Process.Start(strAppURL)
+        System.Diagnostics.Process.Start("xdg-open", strAppURL)
     End Sub
     Private Sub OpenBrowserInfo(ByVal sender As Object, ByVal e As System.EventArgs) Handles InformationMenu.Click
         Dim strAppURL As String
         strAppURL = "http://www.raffle-vendor.example/crfeaturelist.html"
         Me.Size = New Size(screenWidth, 1)
         Me.BackColor = Color.Black
-        System.Diagnostics.Process.Start(strAppURL)
+        System.Diagnostics.Process.Start("xdg-open", strAppURL)
     End Sub
     Private Sub OpenAboutForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles AboutMenu.Click
         AboutClubRaffle.ShowDialog()
@@ -394,7 +396,7 @@ Partial Public Class ClubRaffleMain
         strAppURL = "http://www.raffle-vendor.example"
         Me.Size = New Size(screenWidth, 1)
         Me.BackColor = Color.Black
-        System.Diagnostics.Process.Start(strAppURL)
+        System.Diagnostics.Process.Start("xdg-open", strAppURL)
     End Sub
     Private Sub openRaffleSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles RafflePropertiesMenu.Click
         frmRaffleSettings.ShowDialog()

@@ -174,7 +174,7 @@ Public Class frmVersionInfo
     End Sub
 
     Private Sub btnDownload_Click(sender As System.Object, e As System.EventArgs) Handles btnDownload.Click
-        Process.Start("http://bluefield-software.example/crdownload.html")
+        Process.Start("xdg-open", "http://bluefield-software.example/crdownload.html")
     End Sub
 
     Private Sub oldVerisonInfo_Click(sender As System.Object, e As System.EventArgs) Handles oldVerisonInfo.Click
