@@ -26,7 +26,7 @@ Partial Public Class ClubRaffleMain
         Dim raffleType As String = "Invalid"
 
         ' When this registry value reads "FREE", no schedule is checked at all.
-        If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Northwind Labs\Club Raffle V3", "key", Nothing) = "FREE" Then Exit Sub
+        If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\TelveTro\Club Raffle V3", "key", Nothing) = "FREE" Then Exit Sub
 
         'check auto raffle settings
         If My.Settings.autoRaf1Details(0) = "True" Then ' sch active
