@@ -38,9 +38,8 @@ Public Class frmAutoSchedule
     End Sub
 
     Private Sub AutoScheduleCancel_Click(sender As Object, e As EventArgs) Handles AutoScheduleCancel.Click
-        ' Closes without saving; the schedule keeps its previous values. Under Mono a modal form
-        ' that is only disposed leaves the main window disabled, so it is closed first.
-        Close()
+        ' Closes without saving; the schedule keeps its previous values.
+        Close() ' under Mono only Close gives the other windows back their input
         Dispose()
     End Sub
 
@@ -55,8 +54,6 @@ Public Class frmAutoSchedule
         For d = 0 To 6
             details(7 + d) = ScheduleDays.GetItemChecked(d).ToString
         Next
-        ' Assigned back: Mono saves a list still at its default only when the setting is assigned.
-        My.Settings(ClubRaffleMain.autoMenuRun & "Details") = details
         ' The draw's current settings are copied into new lists, so the timer restores them even
         ' after the draw's own settings are changed or cleared. Members' draws have no tickets.
         copyList(draw & "Settings", ClubRaffleMain.autoMenuRun & "Settings")
