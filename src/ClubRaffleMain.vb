@@ -375,10 +375,10 @@ Partial Public Class ClubRaffleMain
         panelHeight = frmWinners.Height 'save winner panel height before disposing
         frmWinners.Dispose()
         WinnerPanelActive = False
-        ' The winners panel's saved height plus 2 pixels is taken back off the animation area: it
-        ' moves up by that much and grows by the same amount.
-        AnnimationPoint = New Point(AnnimationPoint.X, AnnimationPoint.Y - panelHeight - 2) 'reset the animation location data
-        AnnimationHeight = AnnimationHeight + panelHeight + 2 'reset the annimation height menu bar to top of form
+        ' The winners panel's saved height is given back to the animation area: it moves up by
+        ' that much and grows by the same amount.
+        AnnimationPoint = New Point(AnnimationPoint.X, AnnimationPoint.Y - panelHeight) 'reset the animation location data
+        AnnimationHeight = AnnimationHeight + panelHeight 'reset the annimation height menu bar to top of form
         ImagePanelPoint = New Point(ImagePanelPoint.X, AnnimationPoint.Y)
         If frmAnnimation.Visible = True Then
             frmAnnimation.Location = AnnimationPoint
