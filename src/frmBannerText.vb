@@ -11,12 +11,9 @@ Public Class frmBannerText
         MemberWinUpDown.Value = My.Settings.advertMemberWin
     End Sub
 
-    ''' <summary>
-    ''' Close, not Dispose: under Mono a modal form disposed in its own handler leaves the main
-    ''' window disabled. Load reads the settings again at each showing.
-    ''' </summary>
     Private Sub BannerTextCancel_Click(sender As Object, e As EventArgs) Handles BannerTextCancel.Click
-        Me.Close()
+        Me.Close() ' under Mono only Close gives the other windows back their input
+        Me.Dispose()
     End Sub
 
     Private Sub AdvertFontBtn_Click(sender As Object, e As EventArgs) Handles AdvertFontBtn.Click
@@ -46,6 +43,7 @@ Public Class frmBannerText
         My.Settings.advertRaffleWin = RaffleWinUpDown.Value
         My.Settings.advertMemberWin = MemberWinUpDown.Value
         My.Settings.Save()
-        Me.Close()
+        Me.Close() ' under Mono only Close gives the other windows back their input
+        Me.Dispose()
     End Sub
 End Class

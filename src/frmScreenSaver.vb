@@ -13,9 +13,6 @@ Public Class frmScreenSaver
         ' scrnSaverSize is a percentage of the screen; the picture is centred and keeps its shape.
         PictureBox1.Size = New Size(CInt(Me.Width * My.Settings.scrnSaverSize / 100), CInt(Me.Height * My.Settings.scrnSaverSize / 100))
         PictureBox1.Location = New Point(CInt((Me.Width - PictureBox1.Width) / 2), CInt((Me.Height - PictureBox1.Height) / 2))
-        ' The form is closed, not disposed, so each showing starts its list afresh.
-        ImageFiles.Clear()
-        currentImageNumber = 0
         ' The Free licence saves the folder as "nothing", which does not exist, so the logo shows.
         If IO.Directory.Exists(My.Settings.scrnSaverPath) Then
             For Each pattern In {"*.jpg", "*.png", "*.bmp"}
@@ -49,12 +46,8 @@ Public Class frmScreenSaver
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Close, not Dispose: under Mono a modal form disposed in its own handler leaves the main
-    ''' window disabled.
-    ''' </summary>
     Private Sub closeScreenSaver(sender As Object, e As EventArgs) Handles MyBase.Click, PictureBox1.Click, MyBase.KeyDown
-        ImageTimer.Enabled = False
-        Me.Close()
+        Me.Close() ' under Mono only Close gives the other windows back their input
+        Me.Dispose()
     End Sub
 End Class

@@ -16,12 +16,9 @@ Public Class frmWinnerSettings
         ColumnsUpDown.Value = My.Settings.winnerCols
     End Sub
 
-    ''' <summary>
-    ''' Close, not Dispose: under Mono a modal form disposed in its own handler leaves the main
-    ''' window disabled. Load reads the settings again at each showing.
-    ''' </summary>
     Private Sub WinnerSettingsCancel_Click(sender As Object, e As EventArgs) Handles WinnerSettingsCancel.Click
-        Me.Close()
+        Me.Close() ' under Mono only Close gives the other windows back their input
+        Me.Dispose()
     End Sub
 
     ''' <summary>
@@ -71,6 +68,7 @@ Public Class frmWinnerSettings
         My.Settings.winnerPicture = PictureChoice.Text
         My.Settings.winnerCols = ColumnsUpDown.Value
         My.Settings.Save()
-        Me.Close()
+        Me.Close() ' under Mono only Close gives the other windows back their input
+        Me.Dispose()
     End Sub
 End Class
