@@ -110,12 +110,12 @@ Handles BingoPrizeListMenu1.Click, BingoPrizeListMenu2.Click, BingoPrizeListMenu
         If drawType = "Reverse" Then
 
             For i As Integer = 0 To My.Settings.ActiveDrawWinners.Count - 1
-                ' Saved reverse winners are cancelled and taken out of listofTickets only while
-                ' the big board is visible. Otherwise the ticket list keeps them.
+                ' Saved reverse winners are taken out of listofTickets, and cancelled on the big
+                ' board while it is visible.
                 If frmBigBoard.Visible Then
                     frmBigBoard.cancelTicket(My.Settings.ActiveDrawWinners(i))
-                    listofTickets.Remove(My.Settings.ActiveDrawWinners(i))
                 End If
+                listofTickets.Remove(My.Settings.ActiveDrawWinners(i))
             Next
 
             For i As Integer = 0 To My.Settings.reverseXtraPrize.Count - 1

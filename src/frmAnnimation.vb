@@ -184,7 +184,7 @@ Public Class frmAnnimation
                 ClubRaffleMain.revIntDraw = 0
                 ClubRaffleMain.revIntPos = 0
                 ' A slot that matches the drawn count is set to 0 so it cannot match again.
-                ' revIntPos tells FrameTimer which extra prize was won.
+                ' revIntPos tells FrameTimer that an extra prize was won, revIntDraw at which draw.
                 For intA = 1 To 20
                     If ClubRaffleMain.availTickets - ClubRaffleMain.listofTickets.Count = ClubRaffleMain.revIntPrizes(intA) Then
                         ClubRaffleMain.prizesActive = True
@@ -292,7 +292,7 @@ Public Class frmAnnimation
             ' revIntPos is above 0 only when a reverse draw hit an extra prize slot.
             If ClubRaffleMain.revIntPos > 0 Then
                 My.Settings.reverseXtraPrize.Add(ClubRaffleMain.selectedWinner)
-                My.Settings.reverseXtraWinUsed.Add(CStr(ClubRaffleMain.revIntPos))
+                My.Settings.reverseXtraWinUsed.Add(CStr(ClubRaffleMain.revIntDraw))
             End If
 
             bw.RunWorkerAsync()

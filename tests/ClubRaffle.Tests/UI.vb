@@ -47,12 +47,13 @@ Friend Module UI
     End Function
 
     ''' <summary>Starts the program with the settings at their defaults, as a first start does,
-    ''' and waits for the welcome screen (openAnnimation, 5 s after the main form loads).</summary>
-    Public Sub StartProgram(Optional dialogs As Action(Of Form) = Nothing, Optional answers As Func(Of String, MessageBoxButtons, DialogResult) = Nothing)
+    ''' and waits for the welcome screen (openAnnimation, 5 s after the main form loads);
+    ''' keepSettings starts it with the settings as they are, as a later start does.</summary>
+    Public Sub StartProgram(Optional dialogs As Action(Of Form) = Nothing, Optional answers As Func(Of String, MessageBoxButtons, DialogResult) = Nothing, Optional keepSettings As Boolean = False)
         Messages.Clear()
         Respond = answers
         OnDialog = dialogs
-        Settings.Reset()
+        If Not keepSettings Then Settings.Reset()
         If Watcher Is Nothing Then
             Watcher = New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
         End If

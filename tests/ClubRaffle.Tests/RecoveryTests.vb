@@ -1,0 +1,66 @@
+Imports System.Collections.Specialized
+Imports System.Threading
+
+<TestFixture, Apartment(ApartmentState.STA)>
+Public Class RecoveryTests
+
+    <TearDown>
+    Public Sub Done()
+        StopProgram()
+    End Sub
+
+    Private Shared Function Strings(ParamArray items() As String) As StringCollection
+        Strings = New StringCollection
+        Strings.AddRange(items)
+    End Function
+
+    Private Shared Function ContinueIt(text As String, buttons As MessageBoxButtons) As DialogResult
+        Return If(text.Contains("continue it?"), DialogResult.Yes, DialogResult.No)
+    End Function
+
+    <Test>
+    Public Sub ResumedRaffleKeepsItsWinnersAndPrizePosition()
+        Settings.Reset()
+        Settings.setPrizeList1 = Strings("Prizes", "Car", "Boat", "Bike")
+        Settings.rafflePrizeChecked = "RafflePrizeListMenu1"
+        Settings.raffleThemeChecked = "RaffleThemeMenuBasic1"
+        Settings.raffleReady(2) = "GoodToGo"
+        Settings.raffleTicketSeqs = Strings("Empty", "", "", "1", "10")
+        Settings.ActiveDraw = True
+        Settings.ActiveDrawType = "Raffle"
+        Settings.ActiveDrawWinners = Strings("3", "7")
+        Settings.Save()
+        StartProgram(answers:=AddressOf ContinueIt, keepSettings:=True)
+        Assert.That(Messages.Any(Function(m) m.Contains("unfinished Raffle Draw")), [Is].True)
+        Assert.That(Main.PrizeOnOffer, [Is].EqualTo(2))
+        Assert.That(Main.availPrizes, [Is].EqualTo(1))
+        Assert.That(Main.listofTickets, [Is].EquivalentTo({"1", "2", "4", "5", "6", "8", "9", "10"}))
+        Assert.That(Global.ClubRaffle.My.MyProject.Forms.frmWinners.Controls.Find("Winner2", True)(0).Text, [Is].EqualTo("7"))
+    End Sub
+
+    <Test>
+    Public Sub ResumedReverseRaffleWithoutBoardDropsKnockedOutTicketsAndUsedPrize()
+        Settings.Reset()
+        Settings.setPrizeList1 = Strings("Prizes", "Car", "Boat", "Bike")
+        Settings.reversePrizeChecked = "ReversePrizeListMenu1"
+        Settings.reverseThemeChecked = "ReverseThemeMenuBasic1"
+        Settings.reverseReady(2) = "GoodToGo"
+        Settings.reverseTicketSeqs = Strings("Empty", "", "", "1", "10")
+        Settings.reverseSettings(6) = "1"
+        Settings.reverseSettings(7) = "100"
+        Settings.reverseSettings(10) = "1"
+        ' Slot 1 holds an intermediate prize for the second ticket drawn.
+        Settings.reverseXtraWin(1) = "2"
+        StartProgram(keepSettings:=True)
+        Main.RunReverseRaffle.PerformClick()
+        Assert.That(WaitFor(Function() Settings.ActiveDrawWinners.Count = 3), "the draw did not run")
+        Dim drawn = Settings.ActiveDrawWinners.Cast(Of String).ToList()
+        StopProgram()
+        StartProgram(answers:=AddressOf ContinueIt, keepSettings:=True)
+        Assert.That(Main.listofTickets.Count, [Is].EqualTo(7))
+        Assert.That(Main.listofTickets.Intersect(drawn), [Is].Empty)
+        Assert.That(Main.revIntPrizes(1), [Is].EqualTo(0))
+        Assert.That(Main.availPrizes, [Is].EqualTo(2))
+    End Sub
+
+End Class
