@@ -30,6 +30,7 @@ Public Class RecoveryTests
         Settings.ActiveDrawType = "Raffle"
         Settings.ActiveDrawWinners = Strings("3", "7")
         Settings.Save()
+        Settings.Reload()
         StartProgram(answers:=AddressOf ContinueIt, keepSettings:=True)
         Assert.That(Messages.Any(Function(m) m.Contains("unfinished Raffle Draw")), [Is].True)
         Assert.That(Main.PrizeOnOffer, [Is].EqualTo(2))
