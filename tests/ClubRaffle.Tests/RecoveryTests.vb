@@ -7,6 +7,8 @@ Public Class RecoveryTests
     <TearDown>
     Public Sub Done()
         StopProgram()
+        ' The draws write reports; other tests list the reports folder.
+        Directory.Delete(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "/Club Raffle/Reports", True)
     End Sub
 
     Private Shared Function Strings(ParamArray items() As String) As StringCollection
