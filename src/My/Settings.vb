@@ -3,12 +3,12 @@ Namespace My
     Partial Friend NotInheritable Class MySettings
 
         ''' <summary>
-        ''' Under Mono a list setting that is changed in place, and not assigned, is saved empty
-        ''' while it still holds its default. Each list is assigned to itself before a save.
+        ''' Under Mono a setting that still holds its default, or a list changed in place, is
+        ''' saved empty unless it was assigned. Each value is assigned to itself before a save.
         ''' </summary>
         Private Sub MySettings_SettingsSaving(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
             For Each value As System.Configuration.SettingsPropertyValue In Me.PropertyValues
-                If TypeOf value.PropertyValue Is System.Collections.Specialized.StringCollection Then value.PropertyValue = value.PropertyValue
+                value.PropertyValue = value.PropertyValue
             Next
         End Sub
 
