@@ -1,0 +1,687 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmMembersSettings
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.GroupMembers = New System.Windows.Forms.GroupBox()
+        Me.MemberList = New System.Windows.Forms.ListBox()
+        Me.MemberFilePath = New System.Windows.Forms.TextBox()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.btnMemberFile = New System.Windows.Forms.Button()
+        Me.GroupBox9 = New System.Windows.Forms.GroupBox()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.NumericUpDown6 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.CheckBox4 = New System.Windows.Forms.CheckBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.CheckBox5 = New System.Windows.Forms.CheckBox()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.GroupBox5 = New System.Windows.Forms.GroupBox()
+        Me.CheckBox3 = New System.Windows.Forms.CheckBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.GroupBox6 = New System.Windows.Forms.GroupBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.NumericUpDown2 = New System.Windows.Forms.NumericUpDown()
+        Me.CheckBox6 = New System.Windows.Forms.CheckBox()
+        Me.GroupBox7 = New System.Windows.Forms.GroupBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.NumericUpDown3 = New System.Windows.Forms.NumericUpDown()
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
+        Me.GroupBox8 = New System.Windows.Forms.GroupBox()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.NumericUpDown4 = New System.Windows.Forms.NumericUpDown()
+        Me.CheckBox7 = New System.Windows.Forms.CheckBox()
+        Me.GroupBox13 = New System.Windows.Forms.GroupBox()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.NumericUpDown5 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox14 = New System.Windows.Forms.GroupBox()
+        Me.CheckBox9 = New System.Windows.Forms.CheckBox()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.CheckBox8 = New System.Windows.Forms.CheckBox()
+        Me.SaveTextList = New System.Windows.Forms.Button()
+        Me.CancelTextList = New System.Windows.Forms.Button()
+        Me.GroupMembers.SuspendLayout()
+        Me.GroupBox9.SuspendLayout()
+        CType(Me.NumericUpDown6, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox1.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.GroupBox3.SuspendLayout()
+        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox4.SuspendLayout()
+        Me.GroupBox5.SuspendLayout()
+        Me.GroupBox6.SuspendLayout()
+        CType(Me.NumericUpDown2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox7.SuspendLayout()
+        CType(Me.NumericUpDown3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox8.SuspendLayout()
+        CType(Me.NumericUpDown4, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox13.SuspendLayout()
+        CType(Me.NumericUpDown5, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox14.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'GroupMembers
+        '
+        Me.GroupMembers.Controls.Add(Me.MemberList)
+        Me.GroupMembers.Controls.Add(Me.MemberFilePath)
+        Me.GroupMembers.Controls.Add(Me.Label10)
+        Me.GroupMembers.Controls.Add(Me.btnMemberFile)
+        Me.GroupMembers.Location = New System.Drawing.Point(12, 12)
+        Me.GroupMembers.Name = "GroupMembers"
+        Me.GroupMembers.Size = New System.Drawing.Size(450, 300)
+        Me.GroupMembers.TabIndex = 0
+        Me.GroupMembers.TabStop = False
+        Me.GroupMembers.Text = "Members"
+        '
+        'MemberList
+        '
+        Me.MemberList.FormattingEnabled = True
+        Me.MemberList.Location = New System.Drawing.Point(6, 91)
+        Me.MemberList.Name = "MemberList"
+        Me.MemberList.ScrollAlwaysVisible = True
+        Me.MemberList.Size = New System.Drawing.Size(430, 199)
+        Me.MemberList.TabIndex = 17
+        '
+        'MemberFilePath
+        '
+        Me.MemberFilePath.Location = New System.Drawing.Point(6, 67)
+        Me.MemberFilePath.Name = "MemberFilePath"
+        Me.MemberFilePath.Size = New System.Drawing.Size(430, 20)
+        Me.MemberFilePath.TabIndex = 16
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.ForeColor = System.Drawing.SystemColors.Highlight
+        Me.Label10.Location = New System.Drawing.Point(56, 20)
+        Me.Label10.MaximumSize = New System.Drawing.Size(380, 0)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(380, 39)
+        Me.Label10.TabIndex = 1
+        Me.Label10.Text = "Select the file that contains your member names or numbers. The file must be a te" & _
+            "xt file with one member per line. Create this file manually or export it from yo" & _
+            "ur member database."
+        '
+        'btnMemberFile
+        '
+        Me.btnMemberFile.Image = My.Resources.Resources.folder_horizontal
+        Me.btnMemberFile.Location = New System.Drawing.Point(6, 19)
+        Me.btnMemberFile.Name = "btnMemberFile"
+        Me.btnMemberFile.Size = New System.Drawing.Size(44, 42)
+        Me.btnMemberFile.TabIndex = 15
+        Me.btnMemberFile.UseVisualStyleBackColor = True
+        '
+        'GroupBox9
+        '
+        Me.GroupBox9.Controls.Add(Me.Label9)
+        Me.GroupBox9.Controls.Add(Me.TextBox1)
+        Me.GroupBox9.Controls.Add(Me.NumericUpDown6)
+        Me.GroupBox9.Location = New System.Drawing.Point(12, 318)
+        Me.GroupBox9.Name = "GroupBox9"
+        Me.GroupBox9.Size = New System.Drawing.Size(450, 75)
+        Me.GroupBox9.TabIndex = 11
+        Me.GroupBox9.TabStop = False
+        Me.GroupBox9.Text = "Filler Entries"
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.ForeColor = System.Drawing.SystemColors.Highlight
+        Me.Label9.Location = New System.Drawing.Point(130, 15)
+        Me.Label9.MaximumSize = New System.Drawing.Size(310, 0)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(306, 52)
+        Me.Label9.TabIndex = 2
+        Me.Label9.Text = "Add filler entries so that they make up this percentage (below 100) of the entri" & _
+    "es in the draw, 0 adds none. Enter the text of a filler entry in the box below t" & _
+    "he percentage."
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(6, 45)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(115, 20)
+        Me.TextBox1.TabIndex = 1
+        Me.TextBox1.Text = "Out Of Bounds"
+        '
+        'NumericUpDown6
+        '
+        Me.NumericUpDown6.Location = New System.Drawing.Point(6, 19)
+        Me.NumericUpDown6.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
+        Me.NumericUpDown6.Name = "NumericUpDown6"
+        Me.NumericUpDown6.Size = New System.Drawing.Size(75, 20)
+        Me.NumericUpDown6.TabIndex = 0
+        Me.NumericUpDown6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.CheckBox4)
+        Me.GroupBox1.Controls.Add(Me.Label6)
+        Me.GroupBox1.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.GroupBox1.Location = New System.Drawing.Point(472, 64)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(450, 63)
+        Me.GroupBox1.TabIndex = 4
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "Winners Panel"
+        '
+        'CheckBox4
+        '
+        Me.CheckBox4.AutoSize = True
+        Me.CheckBox4.Location = New System.Drawing.Point(6, 19)
+        Me.CheckBox4.Name = "CheckBox4"
+        Me.CheckBox4.Size = New System.Drawing.Size(95, 17)
+        Me.CheckBox4.TabIndex = 4
+        Me.CheckBox4.Text = "Show Winners"
+        Me.CheckBox4.UseVisualStyleBackColor = True
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.ForeColor = System.Drawing.SystemColors.Highlight
+        Me.Label6.Location = New System.Drawing.Point(130, 15)
+        Me.Label6.MaximumSize = New System.Drawing.Size(310, 0)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(306, 39)
+        Me.Label6.TabIndex = 3
+        Me.Label6.Text = "Select if you would like to display your winners during the draw. If you have mor" & _
+    "e prizes than available space on screen excess prizes will be scrolled. Customis" & _
+    "e the panel in Global Settings."
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.CheckBox5)
+        Me.GroupBox2.Controls.Add(Me.Label12)
+        Me.GroupBox2.Location = New System.Drawing.Point(472, 131)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(450, 75)
+        Me.GroupBox2.TabIndex = 5
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = "Draw Sequence"
+        '
+        'CheckBox5
+        '
+        Me.CheckBox5.AutoSize = True
+        Me.CheckBox5.Location = New System.Drawing.Point(6, 19)
+        Me.CheckBox5.Name = "CheckBox5"
+        Me.CheckBox5.Size = New System.Drawing.Size(122, 17)
+        Me.CheckBox5.TabIndex = 5
+        Me.CheckBox5.Text = "Draw Last Prize First"
+        Me.CheckBox5.UseVisualStyleBackColor = True
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.ForeColor = System.Drawing.SystemColors.Highlight
+        Me.Label12.Location = New System.Drawing.Point(130, 15)
+        Me.Label12.MaximumSize = New System.Drawing.Size(310, 0)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(297, 52)
+        Me.Label12.TabIndex = 2
+        Me.Label12.Text = "Select to draw the prizes from the last prize on the list up to the first, so tha" & _
+    "t the major prize is drawn last. Leave it clear to draw from the first prize down."
+        '
+        'GroupBox3
+        '
+        Me.GroupBox3.Controls.Add(Me.Label14)
+        Me.GroupBox3.Controls.Add(Me.NumericUpDown1)
+        Me.GroupBox3.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.GroupBox3.Location = New System.Drawing.Point(472, 210)
+        Me.GroupBox3.Name = "GroupBox3"
+        Me.GroupBox3.Size = New System.Drawing.Size(450, 49)
+        Me.GroupBox3.TabIndex = 3
+        Me.GroupBox3.TabStop = False
+        Me.GroupBox3.Text = "Countdown"
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.ForeColor = System.Drawing.SystemColors.Highlight
+        Me.Label14.Location = New System.Drawing.Point(130, 14)
+        Me.Label14.MaximumSize = New System.Drawing.Size(310, 0)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(302, 26)
+        Me.Label14.TabIndex = 1
+        Me.Label14.Text = "Choose how long (in seconds) to perform a countdown prior to starting your Member" & _
+    "s draw. Minimum 3 seconds."
+        '
+        'NumericUpDown1
+        '
+        Me.NumericUpDown1.Location = New System.Drawing.Point(6, 19)
+        Me.NumericUpDown1.Minimum = New Decimal(New Integer() {3, 0, 0, 0})
+        Me.NumericUpDown1.Name = "NumericUpDown1"
+        Me.NumericUpDown1.Size = New System.Drawing.Size(75, 20)
+        Me.NumericUpDown1.TabIndex = 0
+        Me.NumericUpDown1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown1.Value = New Decimal(New Integer() {3, 0, 0, 0})
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Controls.Add(Me.Label1)
+        Me.GroupBox4.Controls.Add(Me.CheckBox1)
+        Me.GroupBox4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.GroupBox4.Location = New System.Drawing.Point(12, 399)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(450, 48)
+        Me.GroupBox4.TabIndex = 1
+        Me.GroupBox4.TabStop = False
+        Me.GroupBox4.Text = "Text Banner (Professional Version Option)"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.ForeColor = System.Drawing.SystemColors.Highlight
+        Me.Label1.Location = New System.Drawing.Point(130, 15)
+        Me.Label1.MaximumSize = New System.Drawing.Size(310, 0)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(302, 26)
+        Me.Label1.TabIndex = 1
+        Me.Label1.Text = "Choose if you would like the text banner to be displayed or not during the draw. " & _
+    "Customise the banner in Global Settings."
+        '
+        'CheckBox1
+        '
+        Me.CheckBox1.AutoSize = True
+        Me.CheckBox1.Location = New System.Drawing.Point(6, 19)
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Size = New System.Drawing.Size(114, 17)
+        Me.CheckBox1.TabIndex = 0
+        Me.CheckBox1.Text = "Show Text Banner"
+        Me.CheckBox1.UseVisualStyleBackColor = True
+        '
+        'GroupBox5
+        '
+        Me.GroupBox5.Controls.Add(Me.CheckBox3)
+        Me.GroupBox5.Controls.Add(Me.Label4)
+        Me.GroupBox5.Location = New System.Drawing.Point(472, 12)
+        Me.GroupBox5.Name = "GroupBox5"
+        Me.GroupBox5.Size = New System.Drawing.Size(450, 48)
+        Me.GroupBox5.TabIndex = 6
+        Me.GroupBox5.TabStop = False
+        Me.GroupBox5.Text = "Advertising Panel (Professional Version Option)"
+        '
+        'CheckBox3
+        '
+        Me.CheckBox3.AutoSize = True
+        Me.CheckBox3.Location = New System.Drawing.Point(6, 20)
+        Me.CheckBox3.Name = "CheckBox3"
+        Me.CheckBox3.Size = New System.Drawing.Size(108, 17)
+        Me.CheckBox3.TabIndex = 2
+        Me.CheckBox3.Text = "Show Advertising"
+        Me.CheckBox3.UseVisualStyleBackColor = True
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.ForeColor = System.Drawing.SystemColors.Highlight
+        Me.Label4.Location = New System.Drawing.Point(130, 15)
+        Me.Label4.MaximumSize = New System.Drawing.Size(310, 0)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(308, 26)
+        Me.Label4.TabIndex = 3
+        Me.Label4.Text = "Choose if you would like the advertising panel to be displayed or not during the " & _
+    "draw. Customise the panel in Global Settings."
+        '
+        'GroupBox6
+        '
+        Me.GroupBox6.Controls.Add(Me.Label7)
+        Me.GroupBox6.Controls.Add(Me.NumericUpDown2)
+        Me.GroupBox6.Controls.Add(Me.CheckBox6)
+        Me.GroupBox6.Location = New System.Drawing.Point(472, 263)
+        Me.GroupBox6.Name = "GroupBox6"
+        Me.GroupBox6.Size = New System.Drawing.Size(450, 67)
+        Me.GroupBox6.TabIndex = 7
+        Me.GroupBox6.TabStop = False
+        Me.GroupBox6.Text = "Pause / Re-Draw"
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.ForeColor = System.Drawing.SystemColors.Highlight
+        Me.Label7.Location = New System.Drawing.Point(130, 17)
+        Me.Label7.MaximumSize = New System.Drawing.Size(310, 0)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(302, 39)
+        Me.Label7.TabIndex = 2
+        Me.Label7.Text = "Pause the draw after each winner is drawn or pause the draw for the specified num" & _
+    "ber of seconds. To enable prize Re-Draw you must enable ""Pause after draw""."
+        '
+        'NumericUpDown2
+        '
+        Me.NumericUpDown2.Location = New System.Drawing.Point(6, 38)
+        Me.NumericUpDown2.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NumericUpDown2.Name = "NumericUpDown2"
+        Me.NumericUpDown2.Size = New System.Drawing.Size(75, 20)
+        Me.NumericUpDown2.TabIndex = 1
+        Me.NumericUpDown2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown2.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'CheckBox6
+        '
+        Me.CheckBox6.AutoSize = True
+        Me.CheckBox6.Location = New System.Drawing.Point(6, 19)
+        Me.CheckBox6.Name = "CheckBox6"
+        Me.CheckBox6.Size = New System.Drawing.Size(106, 17)
+        Me.CheckBox6.TabIndex = 0
+        Me.CheckBox6.Text = "Pause after draw"
+        Me.CheckBox6.UseVisualStyleBackColor = True
+        '
+        'GroupBox7
+        '
+        Me.GroupBox7.Controls.Add(Me.Label5)
+        Me.GroupBox7.Controls.Add(Me.NumericUpDown3)
+        Me.GroupBox7.Controls.Add(Me.CheckBox2)
+        Me.GroupBox7.Location = New System.Drawing.Point(12, 451)
+        Me.GroupBox7.Name = "GroupBox7"
+        Me.GroupBox7.Size = New System.Drawing.Size(450, 72)
+        Me.GroupBox7.TabIndex = 2
+        Me.GroupBox7.TabStop = False
+        Me.GroupBox7.Text = "Screen Saver (Professional Version Option)"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.ForeColor = System.Drawing.SystemColors.Highlight
+        Me.Label5.Location = New System.Drawing.Point(130, 20)
+        Me.Label5.MaximumSize = New System.Drawing.Size(310, 0)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(306, 39)
+        Me.Label5.TabIndex = 2
+        Me.Label5.Text = "At the completion of your members draw you can choose to run the inbuilt screen s" & _
+    "aver and if so how long to wait (in seconds) before doing so. Configure the scre" & _
+    "en saver in Global Settings."
+        '
+        'NumericUpDown3
+        '
+        Me.NumericUpDown3.Location = New System.Drawing.Point(6, 42)
+        Me.NumericUpDown3.Name = "NumericUpDown3"
+        Me.NumericUpDown3.Size = New System.Drawing.Size(75, 20)
+        Me.NumericUpDown3.TabIndex = 1
+        Me.NumericUpDown3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'CheckBox2
+        '
+        Me.CheckBox2.AutoSize = True
+        Me.CheckBox2.Location = New System.Drawing.Point(6, 19)
+        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.Size = New System.Drawing.Size(114, 17)
+        Me.CheckBox2.TabIndex = 0
+        Me.CheckBox2.Text = "Run Screen Saver"
+        Me.CheckBox2.UseVisualStyleBackColor = True
+        '
+        'GroupBox8
+        '
+        Me.GroupBox8.Controls.Add(Me.Label8)
+        Me.GroupBox8.Controls.Add(Me.NumericUpDown4)
+        Me.GroupBox8.Controls.Add(Me.CheckBox7)
+        Me.GroupBox8.Location = New System.Drawing.Point(472, 334)
+        Me.GroupBox8.Name = "GroupBox8"
+        Me.GroupBox8.Size = New System.Drawing.Size(450, 67)
+        Me.GroupBox8.TabIndex = 8
+        Me.GroupBox8.TabStop = False
+        Me.GroupBox8.Text = "Minimize"
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.ForeColor = System.Drawing.SystemColors.Highlight
+        Me.Label8.Location = New System.Drawing.Point(130, 17)
+        Me.Label8.MaximumSize = New System.Drawing.Size(310, 0)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(309, 39)
+        Me.Label8.TabIndex = 2
+        Me.Label8.Text = "At the completion of your random draw you can choose to minimize Club Raffle to th" & _
+    "e taskbar and if so how long to wait (in seconds) before doing so. Minimum 2 sec" & _
+    "onds."
+        '
+        'NumericUpDown4
+        '
+        Me.NumericUpDown4.Location = New System.Drawing.Point(6, 38)
+        Me.NumericUpDown4.Minimum = New Decimal(New Integer() {2, 0, 0, 0})
+        Me.NumericUpDown4.Name = "NumericUpDown4"
+        Me.NumericUpDown4.Size = New System.Drawing.Size(75, 20)
+        Me.NumericUpDown4.TabIndex = 1
+        Me.NumericUpDown4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown4.Value = New Decimal(New Integer() {2, 0, 0, 0})
+        '
+        'CheckBox7
+        '
+        Me.CheckBox7.AutoSize = True
+        Me.CheckBox7.Location = New System.Drawing.Point(6, 19)
+        Me.CheckBox7.Name = "CheckBox7"
+        Me.CheckBox7.Size = New System.Drawing.Size(116, 17)
+        Me.CheckBox7.TabIndex = 0
+        Me.CheckBox7.Text = "Minimize after draw"
+        Me.CheckBox7.UseVisualStyleBackColor = True
+        '
+        'GroupBox13
+        '
+        Me.GroupBox13.Controls.Add(Me.Label16)
+        Me.GroupBox13.Controls.Add(Me.NumericUpDown5)
+        Me.GroupBox13.Location = New System.Drawing.Point(472, 405)
+        Me.GroupBox13.Name = "GroupBox13"
+        Me.GroupBox13.Size = New System.Drawing.Size(450, 47)
+        Me.GroupBox13.TabIndex = 9
+        Me.GroupBox13.TabStop = False
+        Me.GroupBox13.Text = "Annimation Speed"
+        '
+        'Label16
+        '
+        Me.Label16.AutoSize = True
+        Me.Label16.ForeColor = System.Drawing.SystemColors.Highlight
+        Me.Label16.Location = New System.Drawing.Point(130, 14)
+        Me.Label16.MaximumSize = New System.Drawing.Size(310, 0)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(310, 26)
+        Me.Label16.TabIndex = 2
+        Me.Label16.Text = "Time between annimation images (in milliseconds). The default is 250 millisecond" & _
+    "s."
+        '
+        'NumericUpDown5
+        '
+        Me.NumericUpDown5.Increment = New Decimal(New Integer() {25, 0, 0, 0})
+        Me.NumericUpDown5.Location = New System.Drawing.Point(6, 17)
+        Me.NumericUpDown5.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
+        Me.NumericUpDown5.Minimum = New Decimal(New Integer() {25, 0, 0, 0})
+        Me.NumericUpDown5.Name = "NumericUpDown5"
+        Me.NumericUpDown5.Size = New System.Drawing.Size(75, 20)
+        Me.NumericUpDown5.TabIndex = 1
+        Me.NumericUpDown5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown5.Value = New Decimal(New Integer() {250, 0, 0, 0})
+        '
+        'GroupBox14
+        '
+        Me.GroupBox14.Controls.Add(Me.CheckBox9)
+        Me.GroupBox14.Controls.Add(Me.Label18)
+        Me.GroupBox14.Controls.Add(Me.CheckBox8)
+        Me.GroupBox14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.GroupBox14.Location = New System.Drawing.Point(472, 456)
+        Me.GroupBox14.Name = "GroupBox14"
+        Me.GroupBox14.Size = New System.Drawing.Size(450, 63)
+        Me.GroupBox14.TabIndex = 2
+        Me.GroupBox14.TabStop = False
+        Me.GroupBox14.Text = "Sounds"
+        '
+        'CheckBox9
+        '
+        Me.CheckBox9.AutoSize = True
+        Me.CheckBox9.Location = New System.Drawing.Point(6, 38)
+        Me.CheckBox9.Name = "CheckBox9"
+        Me.CheckBox9.Size = New System.Drawing.Size(93, 17)
+        Me.CheckBox9.TabIndex = 2
+        Me.CheckBox9.Text = "Sound Effects"
+        Me.CheckBox9.UseVisualStyleBackColor = True
+        '
+        'Label18
+        '
+        Me.Label18.AutoSize = True
+        Me.Label18.ForeColor = System.Drawing.SystemColors.Highlight
+        Me.Label18.Location = New System.Drawing.Point(130, 15)
+        Me.Label18.MaximumSize = New System.Drawing.Size(310, 0)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(305, 39)
+        Me.Label18.TabIndex = 1
+        Me.Label18.Text = "Choose if you would like Windows Text-To-Speech to read out your winners and if y" & _
+    "ou would like to play the theme sound effects."
+        '
+        'CheckBox8
+        '
+        Me.CheckBox8.AutoSize = True
+        Me.CheckBox8.Location = New System.Drawing.Point(6, 19)
+        Me.CheckBox8.Name = "CheckBox8"
+        Me.CheckBox8.Size = New System.Drawing.Size(114, 17)
+        Me.CheckBox8.TabIndex = 0
+        Me.CheckBox8.Text = "Read Out Winners"
+        Me.CheckBox8.UseVisualStyleBackColor = True
+        '
+        'SaveTextList
+        '
+        Me.SaveTextList.Image = My.Resources.Resources.tick
+        Me.SaveTextList.Location = New System.Drawing.Point(843, 532)
+        Me.SaveTextList.Name = "SaveTextList"
+        Me.SaveTextList.Size = New System.Drawing.Size(80, 40)
+        Me.SaveTextList.TabIndex = 10
+        Me.SaveTextList.UseVisualStyleBackColor = True
+        '
+        'CancelTextList
+        '
+        Me.CancelTextList.Image = My.Resources.Resources.cross
+        Me.CancelTextList.Location = New System.Drawing.Point(757, 532)
+        Me.CancelTextList.Name = "CancelTextList"
+        Me.CancelTextList.Size = New System.Drawing.Size(80, 40)
+        Me.CancelTextList.TabIndex = 9
+        Me.CancelTextList.UseVisualStyleBackColor = True
+        '
+        'frmMembersSettings
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoSize = True
+        Me.ClientSize = New System.Drawing.Size(934, 581)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.GroupBox14)
+        Me.Controls.Add(Me.GroupBox13)
+        Me.Controls.Add(Me.GroupBox9)
+        Me.Controls.Add(Me.GroupBox8)
+        Me.Controls.Add(Me.GroupBox7)
+        Me.Controls.Add(Me.GroupBox6)
+        Me.Controls.Add(Me.GroupBox5)
+        Me.Controls.Add(Me.GroupBox4)
+        Me.Controls.Add(Me.GroupBox3)
+        Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.GroupMembers)
+        Me.Controls.Add(Me.SaveTextList)
+        Me.Controls.Add(Me.CancelTextList)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.Name = "frmMembersSettings"
+        Me.ShowIcon = False
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Configure your Members Draw Settings"
+        Me.GroupMembers.ResumeLayout(False)
+        Me.GroupMembers.PerformLayout()
+        Me.GroupBox9.ResumeLayout(False)
+        Me.GroupBox9.PerformLayout()
+        CType(Me.NumericUpDown6, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        Me.GroupBox3.ResumeLayout(False)
+        Me.GroupBox3.PerformLayout()
+        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox4.ResumeLayout(False)
+        Me.GroupBox4.PerformLayout()
+        Me.GroupBox5.ResumeLayout(False)
+        Me.GroupBox5.PerformLayout()
+        Me.GroupBox6.ResumeLayout(False)
+        Me.GroupBox6.PerformLayout()
+        CType(Me.NumericUpDown2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox7.ResumeLayout(False)
+        Me.GroupBox7.PerformLayout()
+        CType(Me.NumericUpDown3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox8.ResumeLayout(False)
+        Me.GroupBox8.PerformLayout()
+        CType(Me.NumericUpDown4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox13.ResumeLayout(False)
+        Me.GroupBox13.PerformLayout()
+        CType(Me.NumericUpDown5, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox14.ResumeLayout(False)
+        Me.GroupBox14.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents SaveTextList As System.Windows.Forms.Button
+    Friend WithEvents CancelTextList As System.Windows.Forms.Button
+    Friend WithEvents GroupMembers As System.Windows.Forms.GroupBox
+    Friend WithEvents MemberList As System.Windows.Forms.ListBox
+    Friend WithEvents MemberFilePath As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents btnMemberFile As System.Windows.Forms.Button
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents NumericUpDown6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+End Class
