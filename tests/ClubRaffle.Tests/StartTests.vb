@@ -60,4 +60,29 @@ Public Class StartTests
         StringAssert.Contains("Exited at", File.ReadAllText(log))
     End Sub
 
+    ''' <summary>
+    ''' Application.Restart would restart the test runner, so the program runs by itself here and
+    ''' is clicked through Global Settings > Factory Reset > OK with xdotool.
+    ''' </summary>
+    <Test>
+    Public Sub FactoryResetRestartsTheProgram()
+        My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\Software\TelveTro\Club Raffle V3", "key", "FREE")
+        Dim exe = GetType(ClubRaffle.ClubRaffleMain).Assembly.Location
+        Dim log = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "/Club Raffle/audit.log"
+        Dim starts = Function() If(File.Exists(log), File.ReadAllText(log).Split({"Started at"}, StringSplitOptions.None).Length - 1, 0)
+        Dim before = starts()
+        Dim program = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False})
+        Try
+            Assert.That(WaitFor(Function() starts() = before + 1), "the program did not start")
+            Pump(7000)
+            For Each action In {"mousemove 517 17 click 1", "mousemove 520 118 click 1", "key Return"}
+                Process.Start("xdotool", action).WaitForExit()
+                Pump(1500)
+            Next
+            Assert.That(WaitFor(Function() starts() = before + 2), "the program did not restart")
+        Finally
+            Process.Start("pkill", "-f """ & exe & """").WaitForExit()
+        End Try
+    End Sub
+
 End Class
