@@ -1,4 +1,17 @@
-' Placeholder so the program builds; the form itself is still to be written.
+''' <summary>
+''' Help > About: the product's name, version, company and copyright, as the assembly gives them.
+''' </summary>
 Public Class AboutClubRaffle
-    Inherits System.Windows.Forms.Form
+
+    Private Sub AboutClubRaffle_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        LabelProductName.Text = My.Application.Info.ProductName
+        LabelVersion.Text = "Version " & My.Application.Info.Version.ToString
+        LabelCompanyName.Text = My.Application.Info.CompanyName
+        LabelCopyright.Text = My.Application.Info.Copyright
+    End Sub
+
+    Private Sub OKButton_Click(sender As System.Object, e As System.EventArgs) Handles OKButton.Click
+        Me.Close()
+    End Sub
+
 End Class

@@ -41,7 +41,7 @@ Public Class frmAnnimation
         Else
             PictureBox1.Image = My.Resources.V3Logo
         End If
-        If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Pragmatic Applications\Club Raffle V3", "key", Nothing) = "FREE" Then
+        If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\TelveTro\Club Raffle V3", "key", Nothing) = "FREE" Then
             PictureBox1.Image = My.Resources.V3Logo
         End If
 
@@ -158,7 +158,7 @@ Public Class frmAnnimation
 
         Randomize()
         If ClubRaffleMain.availPrizes > 0 Then
-            If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Pragmatic Applications\Club Raffle V3", "key", Nothing) = "FREE" Then
+            If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\TelveTro\Club Raffle V3", "key", Nothing) = "FREE" Then
                 If ClubRaffleMain.AnnimationTheme = "Halloween" Or ClubRaffleMain.AnnimationTheme = "Rainbow" Then
 
                     ' Rnd is in [0, 1), so Int(Count * Rnd()) is 0 to Count - 1. With 50 tickets

@@ -117,7 +117,7 @@ Public Class frmImagePanel
         ' A registry key value of "FREE" forces the placeholder picture even when the folder holds
         ' usable images.
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\" & _
-            "Sample Vendor\Club Raffle V3", "key", Nothing) = "FREE" Then
+            "TelveTro\Club Raffle V3", "key", Nothing) = "FREE" Then
             validFolder = False
         End If
 

@@ -58,7 +58,7 @@ Public Class frmScreenSaverSettings
     Private Sub ScreenSaverSettingsSave_Click(sender As Object, e As EventArgs) Handles ScreenSaverSettingsSave.Click
         ' Only when the stored key reads "FREE" is the typed folder discarded and the placeholder
         ' "nothing" saved in its place.
-        If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Pragmatic Applications\Club Raffle V3", "key", Nothing) = "FREE" Then
+        If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\TelveTro\Club Raffle V3", "key", Nothing) = "FREE" Then
             MsgBox("Note: The Free version of Club Raffle does not permit selection of your own images to use in the Screen Saver.", MsgBoxStyle.OkOnly, "Upgrade for Access")
             My.Settings.scrnSaverPath = "nothing"
         Else

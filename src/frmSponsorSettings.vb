@@ -63,9 +63,7 @@ Public Class frmSponsorSettings
     End Sub
 
     Private Sub AdvertisingPanelSave_Click(sender As Object, e As EventArgs) Handles AdvertisingPanelSave.Click
-        ' A missing registry value gives Nothing, which is not equal to "FREE", so the chosen
-        ' folder is kept.
-        If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Pragmatic Applications\Club Raffle V3", "key", Nothing) = "FREE" Then
+        If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\TelveTro\Club Raffle V3", "key", Nothing) = "FREE" Then
             MsgBox("Note: The Free version of Club Raffle does not permit selection of your own images to use in the Advertising Panel.", MsgBoxStyle.OkOnly, "Upgrade for Access")
             My.Settings.sponsorDirectory = "nothing"
         Else

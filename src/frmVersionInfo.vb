@@ -12,9 +12,9 @@ Public Class frmVersionInfo
     Private Sub frmVersionInfo_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim URL As String = "http://www.bluefield-software.example/register/version.txt"
         Dim client As WebClient = New WebClient()
-        If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Pragmatic Applications\Club Raffle", "register", Nothing) = "2964" Then
+        If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle", "register", Nothing) = "2964" Then
             oldVerisonInfo.Visible = True
-            oldVerisonInfo.Text = "V" & My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Pragmatic Applications\Club Raffle", "version", Nothing) & vbNewLine & "INFO"
+            oldVerisonInfo.Text = "V" & My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle", "version", Nothing) & vbNewLine & "INFO"
         End If
         lblVersion.Text = My.Application.Info.Version.Major.ToString() + "." + My.Application.Info.Version.MajorRevision.ToString()
         Dim result As String
@@ -51,7 +51,7 @@ Public Class frmVersionInfo
             End If
         End If
 
-        Dim key_id = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Pragmatic Applications\Club Raffle V3", "key", Nothing)
+        Dim key_id = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle V3", "key", Nothing)
         ' Any key other than FREE or BETA is treated as Professional and looked up on the server.
         If key_id = "FREE" Then
             lblLicense.Text = "Free"
@@ -67,14 +67,14 @@ Public Class frmVersionInfo
             lblUpgrade.Text = "N/A"
             ' Non-Professional licenses take their details from the registry, with "N/A" wherever
             ' a value is absent.
-            lblFName.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Pragmatic Applications\Club Raffle V3", "fname", "N/A")
-            lblLName.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Pragmatic Applications\Club Raffle V3", "lname", "N/A")
+            lblFName.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle V3", "fname", "N/A")
+            lblLName.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle V3", "lname", "N/A")
             lblIPAddress.Text = "N/A"
-            lblEmail.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Pragmatic Applications\Club Raffle V3", "email1", "N/A")
-            lblCountry.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Pragmatic Applications\Club Raffle V3", "ctry", "N/A")
-            lblDate.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Pragmatic Applications\Club Raffle V3", "inst", "N/A")
+            lblEmail.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle V3", "email1", "N/A")
+            lblCountry.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle V3", "ctry", "N/A")
+            lblDate.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle V3", "inst", "N/A")
             lblKey.Text = "N/A"
-            lblCompany.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Pragmatic Applications\Club Raffle V3", "cmpy", "N/A")
+            lblCompany.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle V3", "cmpy", "N/A")
             lblActivated.Text = "N/A"
         End If
 
@@ -179,17 +179,17 @@ Public Class frmVersionInfo
     End Sub
 
     Private Sub oldVerisonInfo_Click(sender As System.Object, e As System.EventArgs) Handles oldVerisonInfo.Click
-        If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Pragmatic Applications\Club Raffle", "register", Nothing) = "2964" Then
+        If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle", "register", Nothing) = "2964" Then
             lblLicense.Text = "Professional"
         Else
             lblLicense.Text = "Free"
         End If
-        lblKey.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Pragmatic Applications\Club Raffle", "key", Nothing)
+        lblKey.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle", "key", Nothing)
         If lblLicense.Text = "Professional" Then
             ' A non-numeric web version label such as "N/A" is passed as 0.
             getActivationInfo("regkey=" + lblKey.Text, If(IsNumeric(lblWebVersion.Text), CDec(lblWebVersion.Text), 0D))
         End If
-        lblVersion.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Pragmatic Applications\Club Raffle", "version", Nothing)
+        lblVersion.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle", "version", Nothing)
         ' Hiding the button keeps the swap to the older registry values to one use per opening of
         ' the form.
         oldVerisonInfo.Visible = False
