@@ -35,14 +35,16 @@ Public Class frmActivate
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle V3", "key", txtKey.Text)
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle V3", "register", "2964")
             MsgBox("Your key has been activated. Please restart Club Raffle.", MsgBoxStyle.OkOnly, "Activation")
-            Me.Close()
+            Me.Close() ' under Mono only Close gives the other windows back their input
+            Me.Dispose()
         Else
             MsgBox("The key could not be activated. Please check the key and your internet connection.", MsgBoxStyle.OkOnly, "Activation Failed")
         End If
     End Sub
 
     Private Sub btnCancel_Click(sender As System.Object, e As System.EventArgs) Handles btnCancel.Click
-        Me.Close()
+        Me.Close() ' under Mono only Close gives the other windows back their input
+        Me.Dispose()
     End Sub
 
 End Class

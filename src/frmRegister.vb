@@ -10,11 +10,13 @@ Public Class frmRegister
         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle V3", "ctry", txtCountry.Text)
         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle V3", "cmpy", txtCompany.Text)
         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle V3", "inst", Now.ToShortDateString)
-        Me.Close()
+        Me.Close() ' under Mono only Close gives the other windows back their input
+        Me.Dispose()
     End Sub
 
     Private Sub btnCancel_Click(sender As System.Object, e As System.EventArgs) Handles btnCancel.Click
-        Me.Close()
+        Me.Close() ' under Mono only Close gives the other windows back their input
+        Me.Dispose()
     End Sub
 
 End Class
