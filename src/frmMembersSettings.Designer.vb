@@ -178,7 +178,6 @@ Partial Class frmMembersSettings
         Me.NumericUpDown6.Name = "NumericUpDown6"
         Me.NumericUpDown6.Size = New System.Drawing.Size(75, 20)
         Me.NumericUpDown6.TabIndex = 0
-        Me.NumericUpDown6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'GroupBox1
         '
@@ -279,7 +278,6 @@ Partial Class frmMembersSettings
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(75, 20)
         Me.NumericUpDown1.TabIndex = 0
-        Me.NumericUpDown1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.NumericUpDown1.Value = New Decimal(New Integer() {3, 0, 0, 0})
         '
         'GroupBox4
@@ -380,7 +378,6 @@ Partial Class frmMembersSettings
         Me.NumericUpDown2.Name = "NumericUpDown2"
         Me.NumericUpDown2.Size = New System.Drawing.Size(75, 20)
         Me.NumericUpDown2.TabIndex = 1
-        Me.NumericUpDown2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.NumericUpDown2.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'CheckBox6
@@ -424,7 +421,6 @@ Partial Class frmMembersSettings
         Me.NumericUpDown3.Name = "NumericUpDown3"
         Me.NumericUpDown3.Size = New System.Drawing.Size(75, 20)
         Me.NumericUpDown3.TabIndex = 1
-        Me.NumericUpDown3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'CheckBox2
         '
@@ -468,7 +464,6 @@ Partial Class frmMembersSettings
         Me.NumericUpDown4.Name = "NumericUpDown4"
         Me.NumericUpDown4.Size = New System.Drawing.Size(75, 20)
         Me.NumericUpDown4.TabIndex = 1
-        Me.NumericUpDown4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.NumericUpDown4.Value = New Decimal(New Integer() {2, 0, 0, 0})
         '
         'CheckBox7
@@ -513,7 +508,6 @@ Partial Class frmMembersSettings
         Me.NumericUpDown5.Name = "NumericUpDown5"
         Me.NumericUpDown5.Size = New System.Drawing.Size(75, 20)
         Me.NumericUpDown5.TabIndex = 1
-        Me.NumericUpDown5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.NumericUpDown5.Value = New Decimal(New Integer() {250, 0, 0, 0})
         '
         'GroupBox14

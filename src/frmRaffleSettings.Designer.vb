@@ -204,7 +204,7 @@ Partial Class frmRaffleSettings
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(75, 20)
         Me.NumericUpDown1.TabIndex = 0
-        Me.NumericUpDown1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown1.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.NumericUpDown1.Value = New Decimal(New Integer() {3, 0, 0, 0})
         '
         'GroupBox4
@@ -305,7 +305,7 @@ Partial Class frmRaffleSettings
         Me.NumericUpDown2.Name = "NumericUpDown2"
         Me.NumericUpDown2.Size = New System.Drawing.Size(75, 20)
         Me.NumericUpDown2.TabIndex = 1
-        Me.NumericUpDown2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown2.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.NumericUpDown2.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'CheckBox6
@@ -349,7 +349,7 @@ Partial Class frmRaffleSettings
         Me.NumericUpDown3.Name = "NumericUpDown3"
         Me.NumericUpDown3.Size = New System.Drawing.Size(75, 20)
         Me.NumericUpDown3.TabIndex = 1
-        Me.NumericUpDown3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown3.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'CheckBox2
         '
@@ -393,7 +393,7 @@ Partial Class frmRaffleSettings
         Me.NumericUpDown4.Name = "NumericUpDown4"
         Me.NumericUpDown4.Size = New System.Drawing.Size(75, 20)
         Me.NumericUpDown4.TabIndex = 1
-        Me.NumericUpDown4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown4.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.NumericUpDown4.Value = New Decimal(New Integer() {2, 0, 0, 0})
         '
         'CheckBox7
@@ -446,7 +446,7 @@ Partial Class frmRaffleSettings
         Me.Start1.Name = "Start1"
         Me.Start1.Size = New System.Drawing.Size(70, 20)
         Me.Start1.TabIndex = 1
-        Me.Start1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Start1.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.Start1.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'End1
@@ -456,7 +456,7 @@ Partial Class frmRaffleSettings
         Me.End1.Name = "End1"
         Me.End1.Size = New System.Drawing.Size(70, 20)
         Me.End1.TabIndex = 2
-        Me.End1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.End1.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'NumberOfTicketSeq
         '
@@ -465,7 +465,7 @@ Partial Class frmRaffleSettings
         Me.NumberOfTicketSeq.Name = "NumberOfTicketSeq"
         Me.NumberOfTicketSeq.Size = New System.Drawing.Size(50, 20)
         Me.NumberOfTicketSeq.TabIndex = 5
-        Me.NumberOfTicketSeq.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumberOfTicketSeq.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.NumberOfTicketSeq.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'GroupBox9
@@ -664,7 +664,7 @@ Partial Class frmRaffleSettings
         Me.NumericUpDown5.Name = "NumericUpDown5"
         Me.NumericUpDown5.Size = New System.Drawing.Size(75, 20)
         Me.NumericUpDown5.TabIndex = 1
-        Me.NumericUpDown5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown5.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.NumericUpDown5.Value = New Decimal(New Integer() {250, 0, 0, 0})
         '
         'GroupBox14

@@ -350,7 +350,7 @@ Partial Class frmReverseSettings
         Me.NumberOfTicketSeq.Name = "NumberOfTicketSeq"
         Me.NumberOfTicketSeq.Size = New System.Drawing.Size(50, 20)
         Me.NumberOfTicketSeq.TabIndex = 0
-        Me.NumberOfTicketSeq.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumberOfTicketSeq.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.NumberOfTicketSeq.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'TicketLayoutPanel
@@ -393,7 +393,7 @@ Partial Class frmReverseSettings
         Me.Start1.Name = "Start1"
         Me.Start1.Size = New System.Drawing.Size(70, 20)
         Me.Start1.TabIndex = 2
-        Me.Start1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Start1.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.Start1.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'End1
@@ -404,7 +404,7 @@ Partial Class frmReverseSettings
         Me.End1.Name = "End1"
         Me.End1.Size = New System.Drawing.Size(70, 20)
         Me.End1.TabIndex = 3
-        Me.End1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.End1.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.End1.Value = New Decimal(New Integer() {100, 0, 0, 0})
         '
         'GroupBox4
@@ -472,7 +472,7 @@ Partial Class frmReverseSettings
         Me.NumericSaver.Name = "NumericSaver"
         Me.NumericSaver.Size = New System.Drawing.Size(75, 20)
         Me.NumericSaver.TabIndex = 1
-        Me.NumericSaver.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericSaver.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'CBoxSaver
         '
@@ -583,7 +583,7 @@ Partial Class frmReverseSettings
         Me.NumericCountdown.Name = "NumericCountdown"
         Me.NumericCountdown.Size = New System.Drawing.Size(75, 20)
         Me.NumericCountdown.TabIndex = 0
-        Me.NumericCountdown.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericCountdown.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.NumericCountdown.Value = New Decimal(New Integer() {3, 0, 0, 0})
         '
         'GroupBox6
@@ -653,7 +653,7 @@ Partial Class frmReverseSettings
         Me.NumericPauseSecs.Name = "NumericPauseSecs"
         Me.NumericPauseSecs.Size = New System.Drawing.Size(38, 20)
         Me.NumericPauseSecs.TabIndex = 1
-        Me.NumericPauseSecs.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericPauseSecs.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.NumericPauseSecs.Value = New Decimal(New Integer() {5, 0, 0, 0})
         '
         'CBoxPause
@@ -697,7 +697,7 @@ Partial Class frmReverseSettings
         Me.NumericMinimize.Name = "NumericMinimize"
         Me.NumericMinimize.Size = New System.Drawing.Size(75, 20)
         Me.NumericMinimize.TabIndex = 1
-        Me.NumericMinimize.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericMinimize.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.NumericMinimize.Value = New Decimal(New Integer() {2, 0, 0, 0})
         '
         'CBoxMinimize
@@ -861,7 +861,7 @@ Partial Class frmReverseSettings
         Me.NumericAnnimation.Name = "NumericAnnimation"
         Me.NumericAnnimation.Size = New System.Drawing.Size(75, 20)
         Me.NumericAnnimation.TabIndex = 5
-        Me.NumericAnnimation.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericAnnimation.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.NumericAnnimation.Value = New Decimal(New Integer() {250, 0, 0, 0})
         '
         'GroupBox14
@@ -1104,7 +1104,7 @@ Partial Class frmReverseSettings
         Me.InterPrize20.Name = "InterPrize20"
         Me.InterPrize20.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize20.TabIndex = 19
-        Me.InterPrize20.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize20.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize19
         '
@@ -1113,7 +1113,7 @@ Partial Class frmReverseSettings
         Me.InterPrize19.Name = "InterPrize19"
         Me.InterPrize19.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize19.TabIndex = 18
-        Me.InterPrize19.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize19.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize18
         '
@@ -1122,7 +1122,7 @@ Partial Class frmReverseSettings
         Me.InterPrize18.Name = "InterPrize18"
         Me.InterPrize18.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize18.TabIndex = 17
-        Me.InterPrize18.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize18.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize17
         '
@@ -1131,7 +1131,7 @@ Partial Class frmReverseSettings
         Me.InterPrize17.Name = "InterPrize17"
         Me.InterPrize17.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize17.TabIndex = 16
-        Me.InterPrize17.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize17.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize16
         '
@@ -1140,7 +1140,7 @@ Partial Class frmReverseSettings
         Me.InterPrize16.Name = "InterPrize16"
         Me.InterPrize16.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize16.TabIndex = 15
-        Me.InterPrize16.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize16.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize15
         '
@@ -1149,7 +1149,7 @@ Partial Class frmReverseSettings
         Me.InterPrize15.Name = "InterPrize15"
         Me.InterPrize15.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize15.TabIndex = 14
-        Me.InterPrize15.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize15.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize14
         '
@@ -1158,7 +1158,7 @@ Partial Class frmReverseSettings
         Me.InterPrize14.Name = "InterPrize14"
         Me.InterPrize14.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize14.TabIndex = 13
-        Me.InterPrize14.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize14.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize13
         '
@@ -1167,7 +1167,7 @@ Partial Class frmReverseSettings
         Me.InterPrize13.Name = "InterPrize13"
         Me.InterPrize13.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize13.TabIndex = 12
-        Me.InterPrize13.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize13.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize12
         '
@@ -1176,7 +1176,7 @@ Partial Class frmReverseSettings
         Me.InterPrize12.Name = "InterPrize12"
         Me.InterPrize12.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize12.TabIndex = 11
-        Me.InterPrize12.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize12.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize11
         '
@@ -1185,7 +1185,7 @@ Partial Class frmReverseSettings
         Me.InterPrize11.Name = "InterPrize11"
         Me.InterPrize11.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize11.TabIndex = 10
-        Me.InterPrize11.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize11.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize4
         '
@@ -1194,7 +1194,7 @@ Partial Class frmReverseSettings
         Me.InterPrize4.Name = "InterPrize4"
         Me.InterPrize4.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize4.TabIndex = 3
-        Me.InterPrize4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize4.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize3
         '
@@ -1203,7 +1203,7 @@ Partial Class frmReverseSettings
         Me.InterPrize3.Name = "InterPrize3"
         Me.InterPrize3.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize3.TabIndex = 2
-        Me.InterPrize3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize3.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize2
         '
@@ -1212,7 +1212,7 @@ Partial Class frmReverseSettings
         Me.InterPrize2.Name = "InterPrize2"
         Me.InterPrize2.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize2.TabIndex = 1
-        Me.InterPrize2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize2.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize1
         '
@@ -1221,7 +1221,7 @@ Partial Class frmReverseSettings
         Me.InterPrize1.Name = "InterPrize1"
         Me.InterPrize1.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize1.TabIndex = 0
-        Me.InterPrize1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize1.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize5
         '
@@ -1230,7 +1230,7 @@ Partial Class frmReverseSettings
         Me.InterPrize5.Name = "InterPrize5"
         Me.InterPrize5.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize5.TabIndex = 4
-        Me.InterPrize5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize5.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize10
         '
@@ -1239,7 +1239,7 @@ Partial Class frmReverseSettings
         Me.InterPrize10.Name = "InterPrize10"
         Me.InterPrize10.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize10.TabIndex = 9
-        Me.InterPrize10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize10.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize9
         '
@@ -1248,7 +1248,7 @@ Partial Class frmReverseSettings
         Me.InterPrize9.Name = "InterPrize9"
         Me.InterPrize9.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize9.TabIndex = 8
-        Me.InterPrize9.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize9.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize8
         '
@@ -1257,7 +1257,7 @@ Partial Class frmReverseSettings
         Me.InterPrize8.Name = "InterPrize8"
         Me.InterPrize8.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize8.TabIndex = 7
-        Me.InterPrize8.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize8.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize7
         '
@@ -1266,7 +1266,7 @@ Partial Class frmReverseSettings
         Me.InterPrize7.Name = "InterPrize7"
         Me.InterPrize7.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize7.TabIndex = 6
-        Me.InterPrize7.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize7.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'InterPrize6
         '
@@ -1275,7 +1275,7 @@ Partial Class frmReverseSettings
         Me.InterPrize6.Name = "InterPrize6"
         Me.InterPrize6.Size = New System.Drawing.Size(48, 20)
         Me.InterPrize6.TabIndex = 5
-        Me.InterPrize6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.InterPrize6.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'Label15
         '

@@ -221,7 +221,7 @@ Partial Class frmScreenSaverSettings
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(59, 20)
         Me.NumericUpDown1.TabIndex = 0
-        Me.NumericUpDown1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NumericUpDown1.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.NumericUpDown1.Value = New Decimal(New Integer() {3, 0, 0, 0})
         '
         'SponsorImageSeqGroup

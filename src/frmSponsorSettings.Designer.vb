@@ -284,7 +284,7 @@ Partial Class frmSponsorSettings
         Me.SponsorTimer.Name = "SponsorTimer"
         Me.SponsorTimer.Size = New System.Drawing.Size(75, 20)
         Me.SponsorTimer.TabIndex = 0
-        Me.SponsorTimer.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.SponsorTimer.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.SponsorTimer.Value = New Decimal(New Integer() {5, 0, 0, 0})
         '
         'frmSponsorSettings
