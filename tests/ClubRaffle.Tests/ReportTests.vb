@@ -35,4 +35,30 @@ Public Class ReportTests
             ",Friday-May-2026 08-00-PM", "Tickets: 6, This includes : 2 Out Of Bounds entries.", "Member File : members.csv"}))
     End Sub
 
+    <Test>
+    Public Sub HelpPagesOpenInTheBrowser()
+        StartProgram()
+        Dim log = Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "/xdg-open.log"
+        File.Delete(log)
+        Main.OnlineHelpMenu.PerformClick()
+        Assert.That(WaitFor(Function() File.Exists(log) AndAlso File.ReadAllText(log).Contains("crhelp.html"), 5000), "the help page was not opened")
+    End Sub
+
+    ''' <summary>A Notepad.Exe of the test's own, first on PATH, keeps what it is asked to show.</summary>
+    <Test>
+    Public Sub AuditFileIsShownInNotepad()
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        File.WriteAllText(folder & "/Notepad.Exe", "#!/bin/sh" & vbLf & "cat ""$(printf '%s' ""$*"" | tr '\\' /)"" > """ & folder & "/shown""" & vbLf)
+        Process.Start("chmod", "+x """ & folder & "/Notepad.Exe""").WaitForExit()
+        Dim search = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & search)
+        Try
+            StartProgram()
+            Main.LogFilesToolStripMenuItem.PerformClick()
+            Assert.That(WaitFor(Function() File.Exists(folder & "/shown") AndAlso File.ReadAllText(folder & "/shown").Contains("Started at"), 5000), "the audit log was not shown")
+        Finally
+            Environment.SetEnvironmentVariable("PATH", search)
+        End Try
+    End Sub
+
 End Class

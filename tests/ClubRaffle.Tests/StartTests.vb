@@ -85,4 +85,16 @@ Public Class StartTests
         End Try
     End Sub
 
+    <Test>
+    Public Sub StartWithoutTheInstallEntryIsRefused()
+        Dim key = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\TelveTro\Club Raffle V3", True)
+        key.DeleteValue("Version")
+        Try
+            StartProgram()
+            Assert.That(Messages.First(), Does.Contain("can not find the required Windows Registry entries"))
+        Finally
+            key.SetValue("Version", "3.0")
+        End Try
+    End Sub
+
 End Class
