@@ -301,9 +301,10 @@ Partial Public Class ClubRaffleMain
         Next
         frmAnnimation.annimation1.Dock = DockStyle.Fill
         ' Image 0 is an optional background and is not counted as a frame.
-        ' Images are read through the file system, as Image.FromFile takes no backslash paths under Mono.
+        ' Images are read through the file system, as Image.FromFile and PictureBox.Load take no
+        ' backslash paths under Mono.
         If My.Computer.FileSystem.FileExists(localDirectory & "0" & imageType) Then frmAnnimation.BackgroundImage = Image.FromStream(New MemoryStream(File.ReadAllBytes(localDirectory & "0" & imageType)))
-        If Not annimationOFF Then frmAnnimation.annimation1.Load(localDirectory & "1" & imageType)
+        If Not annimationOFF Then frmAnnimation.annimation1.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(localDirectory & "1" & imageType)))
 
         Dim tempPic As PictureBox
         ' Frames 2 to AnnimationPics are added hidden. They exist because they were counted in
@@ -314,7 +315,7 @@ Partial Public Class ClubRaffleMain
             tempPic.Dock = DockStyle.Fill
             tempPic.BackColor = Color.Transparent
             tempPic.Visible = False
-            tempPic.Load(localDirectory & q & imageType)
+            tempPic.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(localDirectory & q & imageType)))
             tempPic.SizeMode = PictureBoxSizeMode.StretchImage
             frmAnnimation.Controls.Add(tempPic)
         Next

@@ -15,11 +15,13 @@ Public Class frmControl
             End If
         End If
         Me.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ClubRaffleMain.reDrawTicket = True
         Me.Close()
+        Me.Dispose()
     End Sub
 
 End Class

@@ -8,14 +8,15 @@ Public Class frmRaffleSettings
     End Sub
 
     Private Sub NumericUpDown5_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles NumberOfTicketSeq.ValueChanged
-        ' Each change adds or removes exactly one row. A new row is named from the new value;
-        ' removal uses the current total.
+        ' Rows are removed from the highest down and added as the next number up until the count
+        ' matches, so the names stay numbered 1..N with no gaps for Save's lookups.
         If allLoaded Then
-            If TotalNumberOfTicketSeq > NumberOfTicketSeq.Value Then
+            While TotalNumberOfTicketSeq > NumberOfTicketSeq.Value
                 delSeq(TotalNumberOfTicketSeq)
-            Else
-                addSeq(NumberOfTicketSeq.Value)
-            End If
+            End While
+            While TotalNumberOfTicketSeq < NumberOfTicketSeq.Value
+                addSeq(TotalNumberOfTicketSeq + 1)
+            End While
         End If
     End Sub
 
