@@ -301,7 +301,8 @@ Partial Public Class ClubRaffleMain
         Next
         frmAnnimation.annimation1.Dock = DockStyle.Fill
         ' Image 0 is an optional background and is not counted as a frame.
-        ' Images are read through the file system, as Image.FromFile takes no backslash paths under Mono.
+        ' Images are read through the file system, as Image.FromFile and PictureBox.Load take no
+        ' backslash paths under Mono.
         If My.Computer.FileSystem.FileExists(localDirectory & "0" & imageType) Then frmAnnimation.BackgroundImage = Image.FromStream(New MemoryStream(File.ReadAllBytes(localDirectory & "0" & imageType)))
         If Not annimationOFF Then frmAnnimation.annimation1.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(localDirectory & "1" & imageType)))
 
