@@ -89,7 +89,9 @@ Public Class RaffleTests
     Public Sub PrizeListIsSavedChangedAndDeleted()
         StartProgram()
         SavePrizeList(2, "Bingo Night", "Ham", "Wine", "Cake")
+        Settings.Reload() ' as the next start reads them
         Assert.That(Settings.setPrizeList2, [Is].EqualTo({"Bingo Night", "Ham", "Wine", "Cake"}))
+        Assert.That(Settings.sponsorPosition, [Is].EqualTo("Right"), "a default the save left alone")
         OnDialog = Sub(f)
                        Dim p = CType(f, ClubRaffle.frmPrizeList)
                        p.NumberOfPrizes.Value = 1
