@@ -30,6 +30,7 @@ Partial Class frmControl
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(120, 50)
         Me.Button1.TabIndex = 0
+        Me.Button1.TabStop = False
         Me.Button1.Text = "GO"
         Me.Button1.UseVisualStyleBackColor = True
         '
@@ -40,6 +41,7 @@ Partial Class frmControl
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(120, 50)
         Me.Button2.TabIndex = 1
+        Me.Button2.TabStop = False
         Me.Button2.Text = "Re-Draw"
         Me.Button2.UseVisualStyleBackColor = True
         '

@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The pause dialog. Modal after each winner: GO (or DONE) lets the draw go on, Re-Draw puts the
 ''' last winner back and draws the prize again. Modeless after a key paused the draw: GO lets
-''' the paused frames go on.
+''' the paused frames go on. Its buttons take no focus, so the release of the Space key that
+''' paused the draw does not press GO (a focused button clicks on it under Mono).
 ''' </summary>
 Public Class frmControl
 

@@ -72,9 +72,12 @@ Public Class RaffleTests
         Dim anim = Global.ClubRaffle.My.MyProject.Forms.frmAnnimation
         StartDraw(Main.RunRaffle)
         Assert.That(WaitFor(Function() anim.FrameTimer.Enabled), [Is].True)
-        Main.GetType().GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main, {New KeyEventArgs(Keys.Space)})
+        ' Space goes down on the main window; its release reaches the pause dialog, which has the focus by then.
+        Dim key = Sub(c As Control, raise As String) c.GetType().GetMethod(raise, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.Space)})
+        key(Main, "OnKeyDown")
         Dim control = Application.OpenForms.OfType(Of ClubRaffle.frmControl).Single()
-        Assert.That(control.Button2.Visible, [Is].False)
+        key(If(control.ActiveControl, control), "OnKeyUp")
+        Assert.That(control.Visible And Not control.Button2.Visible, [Is].True)
         Assert.That(WaitFor(Function() Not anim.FrameTimer.Enabled), [Is].True)
         Dim frame = Main.AnnimationSeq
         Pump(1500)
