@@ -33,10 +33,9 @@ Public Class LicenceTests
         If Directory.Exists(Reports) Then Directory.Delete(Reports, True)
     End Sub
 
-    ''' <summary>Runs the dialog's step after the dialog watcher's tick, so that the watcher can
-    ''' answer the message boxes it shows.</summary>
+    ''' <summary>Runs the step on the dialog of type T.</summary>
     Private Function Later(Of T As Form)(act As Action(Of T)) As Action(Of Form)
-        Return Sub(f) f.BeginInvoke(New Action(Sub() act(CType(f, T))))
+        Return Sub(f) act(CType(f, T))
     End Function
 
     <Test>

@@ -17,12 +17,12 @@ Public Class MembersDrawTests
     End Function
 
     ''' <summary>Opens Member Draw > Settings, lets <paramref name="change"/> set it and clicks
-    ''' <paramref name="button"/> once the dialog runs on, so that its message boxes are answered.</summary>
+    ''' <paramref name="button"/>.</summary>
     Private Sub InSettings(change As Action(Of frmMembersSettings), Optional button As String = "SaveTextList")
         OnDialog = Sub(f)
                        Dim s = CType(f, frmMembersSettings)
                        change(s)
-                       s.BeginInvoke(New Action(AddressOf CType(s.Controls.Find(button, False)(0), Button).PerformClick))
+                       CType(s.Controls.Find(button, False)(0), Button).PerformClick()
                    End Sub
         Main.MembersDrawPropertiesMenu.PerformClick()
     End Sub

@@ -122,9 +122,7 @@ Public Class RaffleTests
     Public Sub RaffleSettingsSaveSequencesAndRefuseBadOnes()
         StartProgram()
         Dim refusals As New List(Of String), failure As Exception = Nothing
-        ' Run after the dialog watcher's tick, so that it can answer the refusals' message boxes.
-        OnDialog = Sub(f) f.BeginInvoke(New Action(
-            Sub()
+        OnDialog = Sub(f)
                 Try
                     Dim s = CType(f, ClubRaffle.frmRaffleSettings)
                     For Each bad In {({5, 1}), ({1, 10, 10, 20}), ({1, 4})}
@@ -140,7 +138,7 @@ Public Class RaffleTests
                 Finally
                     If Not f.IsDisposed Then f.Close()
                 End Try
-            End Sub))
+            End Sub
         Main.RafflePropertiesMenu.PerformClick()
         Assert.That(failure, [Is].Null)
         StringAssert.Contains("start number is greater than your end number", refusals(0))

@@ -90,7 +90,9 @@ Friend Module UI
                 f.DialogResult = answer
             ElseIf f.Modal Then
                 Handled.Add(f)
-                If OnDialog IsNot Nothing Then OnDialog(f) Else f.Close()
+                ' Run after this tick, so that the watcher answers the message boxes the action raises.
+                Dim act = OnDialog
+                If act IsNot Nothing Then f.BeginInvoke(New Action(Sub() act(f))) Else f.Close()
             End If
         Next
     End Sub
