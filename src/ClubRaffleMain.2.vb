@@ -436,6 +436,7 @@ Partial Public Class ClubRaffleMain
                 frmImagePanel.ResetImages.Enabled = True
             End If
         Else
+            frmCountdown.Dispose()
             MsgBox("Invalid Theme Selected, there are no image files to use.", vbOKOnly, "Critical Theme Error")
             Exit Sub
         End If

@@ -69,6 +69,7 @@ Partial Public Class ClubRaffleMain
             Loop
             fileReader.Close()
         Else
+            frmCountdown.Dispose()
             MsgBox("The member file does not exist, please select a new file or repair the file specified.", vbOKOnly, "Member File Error")
             run = False
         End If
@@ -280,6 +281,7 @@ Partial Public Class ClubRaffleMain
 
                 If frmImagePanel.Visible = True Then frmImagePanel.ResetImages.Enabled = True
             Else
+                frmCountdown.Dispose()
                 MsgBox("Invalid Theme Selected, there are no image files to use.", MsgBoxStyle.OkOnly, "Critical Theme Error")
             End If
         End If

@@ -283,6 +283,7 @@ Partial Public Class ClubRaffleMain
             End If
 
         Else
+            frmCountdown.Dispose()
             MsgBox("Invalid Theme Selected, there are no image files to use.", MsgBoxStyle.OkOnly, "Critical Theme Error")
         End If
     End Sub
@@ -364,6 +365,7 @@ Partial Public Class ClubRaffleMain
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\TelveTro\Club Raffle V3", "Version", Nothing) Is Nothing Then
             MsgBox("Club Raffle can not find the required Windows Registry entries. If you have just installed the software please ensure you have administrative priviledges and re-install")
             Application.Exit()
+            Exit Sub
         End If
 
         ' An empty or missing key brings up registration and the tour offer. The path below then

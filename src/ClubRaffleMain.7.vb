@@ -126,6 +126,15 @@ Handles BingoPrizeListMenu1.Click, BingoPrizeListMenu2.Click, BingoPrizeListMenu
                 frmWinners.showWinner(My.Settings.reverseXtraPrize(i), PrizeOnOffer)
                 availPrizes = availPrizes - 1
             Next
+            ' Once as many tickets are left as prizes, every ticket drawn wins one, so the last
+            ' saved winners beyond the tickets left won the prizes that followed.
+            For i As Integer = My.Settings.ActiveDrawWinners.Count - (availPrizes - listofTickets.Count) To My.Settings.ActiveDrawWinners.Count - 1
+                PrizeOnOffer = PrizeOnOffer + PrizeDirection
+                If frmWinners.Visible Then
+                    frmWinners.showWinner(My.Settings.ActiveDrawWinners(i), PrizeOnOffer)
+                End If
+                availPrizes = availPrizes - 1
+            Next
             For i As Integer = 0 To My.Settings.reverseXtraWinUsed.Count - 1
                 ' Only indexes 1 to 20 are scanned, so revIntPrizes needs at least 21 elements.
                 ' Every slot matching a used value is set to 0, duplicates included. Int32.Parse

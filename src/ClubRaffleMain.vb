@@ -203,6 +203,10 @@ Partial Public Class ClubRaffleMain
             If frmImagePanel.Visible = True Then
                 SponsorPanelTurnOff.PerformClick()
                 SponsorPanelTurnOn.PerformClick()
+            Else
+                ' Without the advertising panel the width is worked out as its off handler does.
+                AnnimationWidth = screenWidth - IIf(frmBigBoard.Visible, frmBigBoard.Width, 0)
+                If frmAnnimation.Visible = True Then frmAnnimation.Width = AnnimationWidth
             End If
         End If
     End Sub

@@ -118,6 +118,7 @@ Public Class MembersDrawTests
         Dim path = MemberFile("Ann", "Bob", "Cid", "Dee", "Eve")
         RunDraw(path, 0, Sub() File.Delete(path))
         Assert.That(Messages, Has.Member("The member file does not exist, please select a new file or repair the file specified."))
+        Assert.That(UnderCountdown, [Is].Empty)
         Assert.That(Main.RaffleActive, [Is].False)
         Assert.That(Main.rptFile, [Is].Null)
     End Sub

@@ -164,6 +164,7 @@ Public Class RaffleTests
         Settings.reverseSettings(6) = "0"
         Settings.reverseSettings(8) = "25"
         Settings.reverseSettings(10) = "1"
+        Settings.reverseSettings(4) = "False" ' no advertising panel
         Main.ReversePrizeListMenu1.PerformClick()
         Main.ReverseThemeMenuBasic1.PerformClick()
         RunToEnd(Main.RunReverseRaffle)
@@ -174,6 +175,29 @@ Public Class RaffleTests
         Assert.That(WinnerLines(FromLast(Main.rptFile, "Draw Type:")), [Is].EqualTo({"Winner of Prize 3 won by " & drawn(3), "Winner of Prize 2 won by " & drawn(8), "Winner of Prize 1 won by " & drawn(9)}))
         Dim board = Global.ClubRaffle.My.MyProject.Forms.frmBigBoard.BigBoardFlowPanel.Controls.Cast(Of Button)()
         Assert.That(board.Count(Function(t) t.BackColor = Color.Red), [Is].EqualTo(10))
+        ' The next draw, without the board, lays the animation out over the whole width again.
+        Settings.reverseSettings(7) = "100"
+        Main.MainMenu.Visible = True ' as the strip at the top brings it back
+        RunToEnd(Main.RunReverseRaffle)
+        Assert.That(Global.ClubRaffle.My.MyProject.Forms.frmAnnimation.Width, [Is].EqualTo(Main.screenWidth))
+    End Sub
+
+    <Test>
+    Public Sub ThemeWithoutPicturesIsRefusedAboveTheCountdown()
+        Dim empty = Path.Combine(My.Application.Info.DirectoryPath, "Themes", "Empty")
+        Directory.CreateDirectory(empty)
+        Try
+            StartProgram()
+            SetUpRaffle(False, "Meat tray")
+            Main.RaffleThemeMenu.DropDownItems("RaffleThemeEmpty").PerformClick()
+            Main.RaffleMenu.ShowDropDown()
+            Assert.That(WaitFor(Function() Main.RunRaffle.Enabled, 3000), [Is].True)
+            Main.RunRaffle.PerformClick()
+            Assert.That(Messages.Last(), Does.StartWith("Invalid Theme Selected"))
+            Assert.That(UnderCountdown, [Is].Empty)
+        Finally
+            Directory.Delete(empty)
+        End Try
     End Sub
 
     Private Function WinnerLines(report As String) As IEnumerable(Of String)

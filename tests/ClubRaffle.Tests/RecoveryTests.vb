@@ -42,7 +42,7 @@ Public Class RecoveryTests
     End Sub
 
     <Test>
-    Public Sub ResumedReverseRaffleWithoutBoardDropsKnockedOutTicketsAndUsedPrize()
+    Public Sub ResumedReverseRaffleWithoutBoardDropsKnockedOutTicketsAndPrizesWon()
         Settings.Reset()
         Settings.setPrizeList1 = Strings("Prizes", "Car", "Boat", "Bike")
         Settings.reversePrizeChecked = "ReversePrizeListMenu1"
@@ -56,14 +56,20 @@ Public Class RecoveryTests
         Settings.reverseXtraWin(1) = "2"
         StartProgram(keepSettings:=True)
         Main.RunReverseRaffle.PerformClick()
-        Assert.That(WaitFor(Function() Settings.ActiveDrawWinners.Count = 3), "the draw did not run")
+        ' Stopped once the 9th ticket drawn has won prize 2: the 2nd drawn won prize 3.
+        Assert.That(WaitFor(Function() Settings.ActiveDrawWinners.Count = 9), "the draw did not run")
         Dim drawn = Settings.ActiveDrawWinners.Cast(Of String).ToList()
         StopProgram()
         StartProgram(answers:=AddressOf ContinueIt, keepSettings:=True)
-        Assert.That(Main.listofTickets.Count, [Is].EqualTo(7))
+        Assert.That(Main.listofTickets.Count, [Is].EqualTo(1))
         Assert.That(Main.listofTickets.Intersect(drawn), [Is].Empty)
         Assert.That(Main.revIntPrizes(1), [Is].EqualTo(0))
-        Assert.That(Main.availPrizes, [Is].EqualTo(2))
+        Assert.That(Main.availPrizes, [Is].EqualTo(1))
+        Dim panel = Global.ClubRaffle.My.MyProject.Forms.frmWinners
+        Assert.That({panel.Controls.Find("Winner3", True)(0).Text, panel.Controls.Find("Winner2", True)(0).Text}, [Is].EqualTo({drawn(1), drawn(8)}))
+        Dim last = Main.listofTickets(0)
+        WaitForEnd()
+        StringAssert.Contains("Winner of Prize 1 won by " & last, FromLast(Main.auditlog, "Tickets in draw"))
     End Sub
 
 End Class

@@ -88,12 +88,17 @@ Public Class StartTests
     <Test>
     Public Sub StartWithoutTheInstallEntryIsRefused()
         Dim key = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\TelveTro\Club Raffle V3", True)
+        Dim licence = key.GetValue("key", "")
         key.DeleteValue("Version")
+        key.SetValue("key", "")
         Try
             StartProgram()
-            Assert.That(Messages.First(), Does.Contain("can not find the required Windows Registry entries"))
+            ' The program ends there: no registration, no tour offer, no licence written.
+            Assert.That(Messages, [Is].Not.Empty.And.All.Contains("can not find the required Windows Registry entries"))
+            Assert.That(key.GetValue("key"), [Is].Empty)
         Finally
             key.SetValue("Version", "3.0")
+            key.SetValue("key", licence)
         End Try
     End Sub
 

@@ -8,6 +8,8 @@ Imports System.Threading
 Friend Module UI
     ''' <summary>Texts of every message box shown since the program was started.</summary>
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>Those of them that showed while the countdown, which stays on top, was up.</summary>
+    Public ReadOnly UnderCountdown As New List(Of String)
     ''' <summary>How a message box is answered; by default No, Cancel or OK.</summary>
     Public Respond As Func(Of String, MessageBoxButtons, DialogResult)
     ''' <summary>What is done with another modal form once it shows; by default it is closed.</summary>
@@ -51,6 +53,7 @@ Friend Module UI
     ''' keepSettings starts it with the settings as they are, as a later start does.</summary>
     Public Sub StartProgram(Optional dialogs As Action(Of Form) = Nothing, Optional answers As Func(Of String, MessageBoxButtons, DialogResult) = Nothing, Optional keepSettings As Boolean = False)
         Messages.Clear()
+        UnderCountdown.Clear()
         Respond = answers
         OnDialog = dialogs
         If Not keepSettings Then Settings.Reset()
@@ -79,6 +82,7 @@ Friend Module UI
                 Dim text = CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
                 Dim buttons = CType(f.GetType().GetField("msgbox_buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), MessageBoxButtons)
                 Messages.Add(text)
+                If Application.OpenForms.OfType(Of ClubRaffle.frmCountdown).Any(Function(c) c.Visible) Then UnderCountdown.Add(text)
                 Dim answer As DialogResult = DialogResult.OK
                 If Respond IsNot Nothing Then
                     answer = Respond(text, buttons)
