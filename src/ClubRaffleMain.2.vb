@@ -377,9 +377,9 @@ Partial Public Class ClubRaffleMain
 
             'create the first line in the report file
             Try
-                ' The name holds the weekday, month name, year and 12-hour time to the minute. If
+                ' The name holds the weekday, day, month name, year and 12-hour time to the minute. If
                 ' a file already has that name, new lines are appended to it.
-                rptFile = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\Reports\Rev " & Now.ToString("dddd-MMMM-yyyy hh-mm-tt") & ".rpt"
+                rptFile = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\Reports\Rev " & Now.ToString("dddd-dd-MMMM-yyyy hh-mm-tt") & ".rpt"
                 If Not System.IO.Directory.Exists(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\Reports") Then
                     System.IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\Reports")
                 End If
@@ -437,6 +437,10 @@ Partial Public Class ClubRaffleMain
             End If
         Else
             frmCountdown.Dispose()
+            ' The boards shown above go, and the menu that was hidden comes back unlocked.
+            If frmBigBoard.Visible Then frmBigBoard.Dispose()
+            If frmBigBoardXtra.Visible Then frmBigBoardXtra.Dispose()
+            MainMenu.Visible = True
             MsgBox("Invalid Theme Selected, there are no image files to use.", vbOKOnly, "Critical Theme Error")
             Exit Sub
         End If

@@ -241,7 +241,7 @@ Partial Public Class ClubRaffleMain
                 Try
                     ' The name has minute precision, and the writer appends, so two draws
                     ' started in the same minute share one report file.
-                    rptFile = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\Reports\Mem " & Now.ToString("dddd-MMMM-yyyy hh-mm-tt") & ".rpt"
+                    rptFile = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\Reports\Mem " & Now.ToString("dddd-dd-MMMM-yyyy hh-mm-tt") & ".rpt"
                     If Not (System.IO.Directory.Exists(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\Reports")) Then System.IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\Reports")
                     Dim writer As New System.IO.StreamWriter(rptFile, True)
                     writer.WriteLine("Draw Type: Member Draw")
@@ -282,6 +282,7 @@ Partial Public Class ClubRaffleMain
                 If frmImagePanel.Visible = True Then frmImagePanel.ResetImages.Enabled = True
             Else
                 frmCountdown.Dispose()
+                MainMenu.Visible = True ' the menu hidden above comes back unlocked
                 MsgBox("Invalid Theme Selected, there are no image files to use.", MsgBoxStyle.OkOnly, "Critical Theme Error")
             End If
         End If

@@ -235,7 +235,7 @@ Partial Public Class ClubRaffleMain
             Try
                 ' The timestamp is to the minute and uses hyphens, which file names allow. Two
                 ' draws started in the same minute append to one report.
-                rptFile = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\Reports\Raf " & Now.ToString("dddd-MMMM-yyyy hh-mm-tt") & ".rpt"
+                rptFile = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\Reports\Raf " & Now.ToString("dddd-dd-MMMM-yyyy hh-mm-tt") & ".rpt"
 
                 If Not Directory.Exists(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\Reports") Then
                     Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\Reports")
@@ -284,6 +284,7 @@ Partial Public Class ClubRaffleMain
 
         Else
             frmCountdown.Dispose()
+            MainMenu.Visible = True ' the menu hidden above comes back unlocked
             MsgBox("Invalid Theme Selected, there are no image files to use.", MsgBoxStyle.OkOnly, "Critical Theme Error")
         End If
     End Sub

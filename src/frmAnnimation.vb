@@ -138,7 +138,9 @@ Public Class frmAnnimation
             ' offered again.
             ClubRaffleMain.listofTickets.Add(ClubRaffleMain.selectedWinner)
             My.Settings.ActiveDrawWinners.Remove(ClubRaffleMain.selectedWinner)
-            bw.RunWorkerAsync()
+            ' Saved on this thread, so the save has finished before the next winner is added and
+            ' the worker is free for that winner's save.
+            My.Settings.Save()
             ClubRaffleMain.availPrizes = ClubRaffleMain.availPrizes + 1
             ClubRaffleMain.PrizeOnOffer = ClubRaffleMain.PrizeOnOffer - ClubRaffleMain.PrizeDirection
             ClubRaffleMain.reDrawTicket = False

@@ -170,9 +170,12 @@ Public Class frmBigBoard
             mysizef = myGraphics.MeasureString(myString, mystringFont)
             Do While mysizef.Height < ctl.Height - 7 And mysizef.Width < ctl.Width - 10 And fontSize < 100
                 fontSize += 0.25
+                mystringFont.Dispose()
                 mystringFont = New System.Drawing.Font(ctl.Font.FontFamily, fontSize)
                 mysizef = myGraphics.MeasureString(myString, mystringFont)
             Loop
+            mystringFont.Dispose()
+            myGraphics.Dispose()
             fontSize -= 0.25
             ctl.Font = New Font(ctl.Font.FontFamily, fontSize)
         Next

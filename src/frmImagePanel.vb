@@ -172,45 +172,57 @@ Public Class frmImagePanel
     End Sub
 
     ''' <summary>
-    ''' Disposes each previous image before a new one is assigned, so repeated ticks do not keep old
-    ''' bitmaps alive.
+    ''' Disposes each previous image and clears the box before a new one is assigned, so repeated
+    ''' ticks do not keep old bitmaps alive and a failed load leaves no disposed image to paint.
     ''' </summary>
     Private Sub loadImages()
         If PictureBox1.Image IsNot Nothing Then
             PictureBox1.Image.Dispose()
+            PictureBox1.Image = Nothing
         End If
         If PictureBox2.Image IsNot Nothing Then
             PictureBox2.Image.Dispose()
+            PictureBox2.Image = Nothing
         End If
         If PictureBox3.Image IsNot Nothing Then
             PictureBox3.Image.Dispose()
+            PictureBox3.Image = Nothing
         End If
         If PictureBox4.Image IsNot Nothing Then
             PictureBox4.Image.Dispose()
+            PictureBox4.Image = Nothing
         End If
         If PictureBox5.Image IsNot Nothing Then
             PictureBox5.Image.Dispose()
+            PictureBox5.Image = Nothing
         End If
         If PictureBox6.Image IsNot Nothing Then
             PictureBox6.Image.Dispose()
+            PictureBox6.Image = Nothing
         End If
         If PictureBox7.Image IsNot Nothing Then
             PictureBox7.Image.Dispose()
+            PictureBox7.Image = Nothing
         End If
         If PictureBox8.Image IsNot Nothing Then
             PictureBox8.Image.Dispose()
+            PictureBox8.Image = Nothing
         End If
         If PictureBox9.Image IsNot Nothing Then
             PictureBox9.Image.Dispose()
+            PictureBox9.Image = Nothing
         End If
         If PictureBox10.Image IsNot Nothing Then
             PictureBox10.Image.Dispose()
+            PictureBox10.Image = Nothing
         End If
         If PictureBox11.Image IsNot Nothing Then
             PictureBox11.Image.Dispose()
+            PictureBox11.Image = Nothing
         End If
         If PictureBox12.Image IsNot Nothing Then
             PictureBox12.Image.Dispose()
+            PictureBox12.Image = Nothing
         End If
 
         If validFolder Then
@@ -243,31 +255,35 @@ Public Class frmImagePanel
 
             Else
 
-                ' In sequential order the index moves on only after a successful Load. The index
-                ' is a field, so the next tick carries on from where this one stopped.
+                ' In sequential order the index moves on after each Load, even one that fails. The
+                ' index is a field, so the next tick carries on from where this one stopped.
                 Try
                     PictureBox1.Load(ImageFiles(currentImageNumber))
-                    incrementImageToLoad()
                 Catch ex As Exception
 
+                Finally
+                    incrementImageToLoad()
                 End Try
                 Try
                     PictureBox2.Load(ImageFiles(currentImageNumber))
-                    incrementImageToLoad()
                 Catch ex As Exception
 
+                Finally
+                    incrementImageToLoad()
                 End Try
                 Try
                     PictureBox3.Load(ImageFiles(currentImageNumber))
-                    incrementImageToLoad()
                 Catch ex As Exception
 
+                Finally
+                    incrementImageToLoad()
                 End Try
                 Try
                     PictureBox4.Load(ImageFiles(currentImageNumber))
-                    incrementImageToLoad()
                 Catch ex As Exception
 
+                Finally
+                    incrementImageToLoad()
                 End Try
 
             End If
@@ -301,9 +317,10 @@ Public Class frmImagePanel
                 Else
                     Try
                         PictureBox5.Load(ImageFiles(currentImageNumber))
-                        incrementImageToLoad()
                     Catch ex As Exception
 
+                    Finally
+                        incrementImageToLoad()
                     End Try
                 End If
             Else
@@ -325,9 +342,10 @@ Public Class frmImagePanel
                 Else
                     Try
                         PictureBox6.Load(ImageFiles(currentImageNumber))
-                        incrementImageToLoad()
                     Catch ex As Exception
 
+                    Finally
+                        incrementImageToLoad()
                     End Try
                 End If
             Else
@@ -349,9 +367,10 @@ Public Class frmImagePanel
                 Else
                     Try
                         PictureBox7.Load(ImageFiles(currentImageNumber))
-                        incrementImageToLoad()
                     Catch ex As Exception
 
+                    Finally
+                        incrementImageToLoad()
                     End Try
                 End If
             Else
@@ -374,9 +393,10 @@ Public Class frmImagePanel
                 Else
                     Try
                         PictureBox8.Load(ImageFiles(currentImageNumber))
-                        incrementImageToLoad()
                     Catch ex As Exception
 
+                    Finally
+                        incrementImageToLoad()
                     End Try
                 End If
             Else
@@ -399,9 +419,10 @@ Public Class frmImagePanel
                 Else
                     Try
                         PictureBox9.Load(ImageFiles(currentImageNumber))
-                        incrementImageToLoad()
                     Catch ex As Exception
 
+                    Finally
+                        incrementImageToLoad()
                     End Try
                 End If
             Else
@@ -424,9 +445,10 @@ Public Class frmImagePanel
                 Else
                     Try
                         PictureBox10.Load(ImageFiles(currentImageNumber))
-                        incrementImageToLoad()
                     Catch ex As Exception
 
+                    Finally
+                        incrementImageToLoad()
                     End Try
                 End If
             Else
@@ -448,9 +470,10 @@ Public Class frmImagePanel
                 Else
                     Try
                         PictureBox11.Load(ImageFiles(currentImageNumber))
-                        incrementImageToLoad()
                     Catch ex As Exception
 
+                    Finally
+                        incrementImageToLoad()
                     End Try
                 End If
             Else
@@ -472,9 +495,10 @@ Public Class frmImagePanel
                 Else
                     Try
                         PictureBox12.Load(ImageFiles(currentImageNumber))
-                        incrementImageToLoad()
                     Catch ex As Exception
 
+                    Finally
+                        incrementImageToLoad()
                     End Try
                 End If
             Else

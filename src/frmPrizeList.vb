@@ -116,7 +116,7 @@ Public Class frmPrizeList
         ' Prize1 comes from the designer, so building starts after it.
         TotalNumberOfPrizes = 1
         ' An erased list has no index 1, so Prize1 keeps its designer text.
-        If listofPrizes(0) <> "Empty" Then
+        If listofPrizes.Count > 1 Then
             Prize1.Text = listofPrizes(1)
         End If
         PrizeLayoutPanel.SuspendLayout()

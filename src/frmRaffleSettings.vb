@@ -76,15 +76,16 @@ Public Class frmRaffleSettings
     End Sub
 
     ''' <summary>
-    ''' Removes the four controls whose names end in i and lowers the running total by one.
+    ''' Disposes the four controls whose names end in i, which takes them out of the panel, and
+    ''' lowers the running total by one.
     ''' </summary>
     Private Sub delSeq(ByVal i)
         Dim con = ("Colour" & i), pre = ("Prefix" & i), sta = ("Start" & i), fin = ("End" & i)
 
-        TicketLayoutPanel.Controls.RemoveByKey(fin)
-        TicketLayoutPanel.Controls.RemoveByKey(sta)
-        TicketLayoutPanel.Controls.RemoveByKey(pre)
-        TicketLayoutPanel.Controls.RemoveByKey(con)
+        TicketLayoutPanel.Controls(fin).Dispose()
+        TicketLayoutPanel.Controls(sta).Dispose()
+        TicketLayoutPanel.Controls(pre).Dispose()
+        TicketLayoutPanel.Controls(con).Dispose()
 
         TotalNumberOfTicketSeq = CInt(i - 1)
     End Sub

@@ -143,6 +143,7 @@ Public Class frmReport
                         drawEnd.Text = lineIn.Substring(11, lineIn.Length - 11)
                     End If
                 Loop
+                rptStream.Close()
             Else
                 MessageBox.Show("File Does Not Exist")
             End If
@@ -207,7 +208,7 @@ Public Class frmReport
             ' stopped.
             prtLineStart = 0
             For pageNo As Integer = 1 To totPages
-                For i As Integer = prtLineStart To (60 * pageNo)
+                For i As Integer = prtLineStart To (60 * pageNo) - 1
                     If TicketBox.Lines.Count > i Then
                         prtTickets += TicketBox.Lines(i) & vbCrLf
                     End If

@@ -109,10 +109,10 @@ Public Class frmReverseSettings
         Dim iStart As String = "Start" & i
         Dim iEnd As String = "End" & i
 
-        TicketLayoutPanel.Controls.RemoveByKey(iEnd)
-        TicketLayoutPanel.Controls.RemoveByKey(iStart)
-        TicketLayoutPanel.Controls.RemoveByKey(iPrefix)
-        TicketLayoutPanel.Controls.RemoveByKey(iColour)
+        TicketLayoutPanel.Controls(iEnd).Dispose()
+        TicketLayoutPanel.Controls(iStart).Dispose()
+        TicketLayoutPanel.Controls(iPrefix).Dispose()
+        TicketLayoutPanel.Controls(iColour).Dispose()
 
         TotalNumberOfTicketSeq = i - 1
     End Sub

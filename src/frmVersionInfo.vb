@@ -16,7 +16,7 @@ Public Class frmVersionInfo
             oldVerisonInfo.Visible = True
             oldVerisonInfo.Text = "V" & My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\TelveTro\Club Raffle", "version", Nothing) & vbNewLine & "INFO"
         End If
-        lblVersion.Text = My.Application.Info.Version.Major.ToString() + "." + My.Application.Info.Version.MajorRevision.ToString()
+        lblVersion.Text = My.Application.Info.Version.Major.ToString() + "." + My.Application.Info.Version.Minor.ToString()
         Dim result As String
         Try
             Dim reader As StreamReader = New StreamReader(client.OpenRead(URL))

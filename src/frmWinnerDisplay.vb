@@ -23,7 +23,7 @@ Public Class frmWinnerDisplay
             sToSpeak = "And the winner is," + Button1.Text.Replace("-", ",")
 
             Dim sr As System.IO.StreamWriter = New System.IO.StreamWriter(ClubRaffleMain.auditlog, True)
-            sr.WriteLine(Now.ToString("dddd-MMMM-yyyy hh-mm-tt") & "Winner of Prize " & ClubRaffleMain.PrizeOnOffer & " won by " & Button1.Text)
+            sr.WriteLine(Now.ToString("dddd-dd-MMMM-yyyy hh-mm-tt") & "Winner of Prize " & ClubRaffleMain.PrizeOnOffer & " won by " & Button1.Text)
             sr.Close()
             ' Only prize 1 is kept as the major prize winner.
             If ClubRaffleMain.PrizeOnOffer = 1 Then
@@ -52,6 +52,7 @@ Public Class frmWinnerDisplay
         ' 100.
         While sizeOfString.Width < Button1.Width And sizeOfString.Height < (ClubRaffleMain.AnnimationHeight / 3) And newFontSize < 100
             newFontSize += 1
+            testFont.Dispose()
             Try
                 testFont = New Font(Button1.Font.FontFamily, newFontSize)
             Catch
@@ -63,6 +64,8 @@ Public Class frmWinnerDisplay
         ' loop ending at 60 gives 55. If the start size of 8.25 already fails, the loop never runs
         ' and 3.25 is used.
         Button1.Font = New Font(testFont.FontFamily, newFontSize - 5)
+        testFont.Dispose()
+        grTest.Dispose()
         Timer1.Enabled = True
         If ClubRaffleMain.useSpeech = True Then
             synth.Volume = 100

@@ -12,7 +12,7 @@ Public Class frmWinners
         ' CInt rounds to the nearest whole number, so the column width times winnerCols can end up
         ' a pixel over the space. This step drops one pixel when that happens.
         Dim varColWidth As Integer = CInt((Me.Width - PictureBox1.Width) / My.Settings.winnerCols)
-        If varColWidth * My.Settings.winnerCols > Me.Width - PicButton1.Width Then varColWidth -= 1
+        If varColWidth * My.Settings.winnerCols > Me.Width - PictureBox1.Width Then varColWidth -= 1
         FlowLayoutPanel1.Width = varColWidth * My.Settings.winnerCols
         ' The side picture takes whatever width the columns leave, so together they always fill
         ' the form. For example, a 958 form with a 120 picture and 4 columns gives 838 / 4 =
@@ -132,15 +132,19 @@ Public Sub LoadPrizes(varPrizes As Integer)
         sizeF = varg.MeasureString(varTextFaName, varFnt)
         Do Until sizeF.Height >= Prize1.Height - 10 Or varSize >= 100
             varSize += 0.25
+            varFnt.Dispose()
             varFnt = New Font(Prize1.Font.FontFamily, varSize)
             sizeF = varg.MeasureString(varTextFaName, varFnt)
         Loop
         varSize -= 0.25
         Do Until sizeF.Width <= Prize1.Width - 15 Or varSize <= 4
             varSize -= 0.25
+            varFnt.Dispose()
             varFnt = New Font(Prize1.Font.FontFamily, varSize)
             sizeF = varg.MeasureString(varTextFaName, varFnt)
         Loop
+        varFnt.Dispose()
+        varg.Dispose()
         Prize1.Font = New Font(Prize1.Font.FontFamily, varSize)
 
 
@@ -188,15 +192,19 @@ Public Sub LoadPrizes(varPrizes As Integer)
             sizeF = varg.MeasureString(varTextFaName, varFnt)
             Do Until sizeF.Height >= varPrizeText.Height - 10 Or varSize >= 100
                 varSize += 0.25
+                varFnt.Dispose()
                 varFnt = New Font(varPrizeText.Font.FontFamily, varSize)
                 sizeF = varg.MeasureString(varTextFaName, varFnt)
             Loop
             varSize -= 0.25
             Do Until sizeF.Width <= varPrizeText.Width - 15 Or varSize <= 4
                 varSize -= 0.25
+                varFnt.Dispose()
                 varFnt = New Font(varPrizeText.Font.FontFamily, varSize)
                 sizeF = varg.MeasureString(varTextFaName, varFnt)
             Loop
+            varFnt.Dispose()
+            varg.Dispose()
             varPrizeText.Font = New Font(varPrizeText.Font.FontFamily, varSize)
 
             varWinnerText.Name = "Winner" & i
@@ -302,15 +310,19 @@ Public Sub LoadPrizes(varPrizes As Integer)
         sizeF = varg.MeasureString(varTextFaName, varFnt)
         Do Until sizeF.Height >= varControls(0).Height - 10 Or varSize >= 100
             varSize += 0.25
+            varFnt.Dispose()
             varFnt = New Font(varControls(0).Font.FontFamily, varSize)
             sizeF = varg.MeasureString(varTextFaName, varFnt)
         Loop
         varSize -= 0.25
         Do Until sizeF.Width <= varControls(0).Width - 15 Or varSize <= 1
             varSize -= 0.25
+            varFnt.Dispose()
             varFnt = New Font(varControls(0).Font.FontFamily, varSize)
             sizeF = varg.MeasureString(varTextFaName, varFnt)
         Loop
+        varFnt.Dispose()
+        varg.Dispose()
         varControls(0).Font = New Font(varControls(0).Font.FontFamily, varSize)
 
         varControls = FlowLayoutPanel1.Controls.Find("PrizePanel" & prizeNumber, True)
@@ -320,10 +332,11 @@ Public Sub LoadPrizes(varPrizes As Integer)
     End Sub
 
     ''' <summary>
-    ''' This puts the side picture back after the draw number image, then disables the timer so it
-    ''' runs only once per draw.
+    ''' This puts the side picture back in place of the draw number image, which it disposes, then
+    ''' disables the timer so it runs only once per draw.
     ''' </summary>
     Private Sub DrawTimer_Tick(sender As Object, e As EventArgs) Handles DrawTimer.Tick
+        PictureBox1.Image.Dispose()
         Select Case My.Settings.winnerPicture
             Case "chest"
                 PictureBox1.Image = My.Resources.chest
@@ -366,6 +379,9 @@ Public Sub LoadPrizes(varPrizes As Integer)
         y = tgtBitmap.Height / 2 + 200 - sz.Height / 2
         x = tgtBitmap.Width / 2 - sz.Width / 2
         g.DrawString(txt, fnt, Brushes.Red, x, y)
+        g.Dispose()
+        fnt.Dispose()
+        PictureBox1.Image.Dispose()
         PictureBox1.Image = tgtBitmap
 
 

@@ -44,6 +44,8 @@ Public Class RaffleTests
             Assert.That(Global.ClubRaffle.My.MyProject.Forms.frmWinners.Controls.Find("Winner" & p, True)(0).Text, [Is].EqualTo(winners(p - 1)))
         Next
         Assert.That(Settings.ActiveDraw, [Is].False)
+        ' The report is named by its start, the day of the month included.
+        Assert.That(Path.GetFileName(Main.rptFile), Does.StartWith("Raf " & Now.ToString("dddd-dd-MMMM-yyyy ")))
     End Sub
 
     <Test>
@@ -195,6 +197,24 @@ Public Class RaffleTests
             Main.RunRaffle.PerformClick()
             Assert.That(Messages.Last(), Does.StartWith("Invalid Theme Selected"))
             Assert.That(UnderCountdown, [Is].Empty)
+            ' A reverse raffle shows its board before the theme check; the refusal takes it away
+            ' and gives the menu back.
+            OnDialog = Sub(f)
+                           Dim s = CType(f, ClubRaffle.frmReverseSettings)
+                           SetSequences(s, 1, 10)
+                           s.btn50.Checked = True
+                           s.SaveTextList.PerformClick()
+                       End Sub
+            Main.ReverseRafflePropertiesMenu.PerformClick()
+            Main.ReversePrizeListMenu1.PerformClick()
+            Main.ReverseRaffleThemeMenu.DropDownItems("ReverseThemeEmpty").PerformClick()
+            Main.MainMenu.Visible = True ' as the strip at the top brings it back
+            Main.ReverseRaffleMenu.ShowDropDown()
+            Assert.That(WaitFor(Function() Main.RunReverseRaffle.Enabled, 3000), [Is].True)
+            Main.RunReverseRaffle.PerformClick()
+            Assert.That(Messages.Last(), Does.StartWith("Invalid Theme Selected"))
+            Assert.That(Application.OpenForms.OfType(Of ClubRaffle.frmBigBoard).Any(Function(b) b.Visible), [Is].False)
+            Assert.That(Main.MainMenu.Visible And Main.UnLockMenu.Visible, [Is].True)
         Finally
             Directory.Delete(empty)
         End Try
