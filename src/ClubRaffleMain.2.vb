@@ -377,8 +377,8 @@ Partial Public Class ClubRaffleMain
 
             'create the first line in the report file
             Try
-                ' The name holds the weekday, day, month name, year and 12-hour time to the minute. If
-                ' a file already has that name, new lines are appended to it.
+                ' The name holds the weekday, day, month name, year and 12-hour time to the
+                ' minute. If a file already has that name, new lines are appended to it.
                 rptFile = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\Reports\Rev " & Now.ToString("dddd-dd-MMMM-yyyy hh-mm-tt") & ".rpt"
                 If Not System.IO.Directory.Exists(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\Reports") Then
                     System.IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\Reports")
