@@ -1,4 +1,0 @@
-Partial Class ClubRaffleMain
-    Inherits System.Windows.Forms.Form
-
-End Class
