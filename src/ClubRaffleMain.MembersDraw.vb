@@ -159,10 +159,10 @@ Partial Public Class ClubRaffleMain
             ' PrizeOnOffer starts one position outside the 1..availPrizes range, on the side
             ' the draw steps in from: 0 when going up, availPrizes + 1 when going down.
             If My.Settings.memberSettings.Item(5) = False Then
-                PrizeDirection = 1
+                PrizeDirection = Direction.up
                 PrizeOnOffer = 0
             Else
-                PrizeDirection = -1
+                PrizeDirection = Direction.down
                 PrizeOnOffer = availPrizes + 1
             End If
 

@@ -190,13 +190,13 @@ Partial Public Class ClubRaffleMain
 
             If Not CBool(My.Settings.raffleSettings(5)) Then
                 'if orientation top to bottom
-                PrizeDirection = 1
+                PrizeDirection = Direction.up
                 ' Top to bottom starts before prize 1 and steps up. Bottom to top starts at
                 ' availPrizes + 1 and steps down.
                 PrizeOnOffer = 0
             Else
                 'if orientation bottom to top
-                PrizeDirection = -1
+                PrizeDirection = Direction.down
                 PrizeOnOffer = availPrizes + 1
             End If
 

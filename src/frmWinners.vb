@@ -274,7 +274,7 @@ Public Sub LoadPrizes(varPrizes As Integer)
             FlowLayoutPanel1.PerformLayout()
         Next
         ' Correct scroll bar start position
-        If ClubRaffleMain.PrizeDirection = -1 Then
+        If ClubRaffleMain.PrizeDirection = Direction.down Then
             FlowLayoutPanel1.Controls.Find("Prize" & varPrizes, True)(0).Focus()
             FlowLayoutPanel1.PerformLayout()
             FlowLayoutPanel1.HorizontalScroll.Value = FlowLayoutPanel1.HorizontalScroll.Maximum
