@@ -38,9 +38,9 @@ Partial Public Class ClubRaffleMain
 
         ' Unticking every item first leaves only the clicked list ticked. Each drop-down entry is
         ' cast to ToolStripMenuItem.
-        For Each Me_Menu As ToolStripMenuItem In MembersDrawPrizesMenu.DropDownItems
-            Me_Menu.Checked = False
-            Me_Menu.Image = Nothing
+        For Each item As ToolStripMenuItem In MembersDrawPrizesMenu.DropDownItems
+            item.Checked = False
+            item.Image = Nothing
         Next
         sender.Checked = True
         sender.Image = My.Resources.tick
@@ -54,9 +54,9 @@ Partial Public Class ClubRaffleMain
     Private Sub ReversePrizeListMenu_Click(sender As Object, e As EventArgs) _
         Handles ReversePrizeListMenu1.Click, ReversePrizeListMenu2.Click, ReversePrizeListMenu3.Click, ReversePrizeListMenu4.Click, ReversePrizeListMenu5.Click, ReversePrizeListMenu6.Click, ReversePrizeListMenu7.Click, ReversePrizeListMenu8.Click, ReversePrizeListMenu9.Click, ReversePrizeListMenu10.Click
 
-        For Each RevMenu As ToolStripMenuItem In ReverseRafflePrizesMenu.DropDownItems
-            RevMenu.Checked = False
-            RevMenu.Image = Nothing
+        For Each item As ToolStripMenuItem In ReverseRafflePrizesMenu.DropDownItems
+            item.Checked = False
+            item.Image = Nothing
         Next
         sender.Checked = True
         sender.Image = My.Resources.tick
@@ -69,9 +69,9 @@ Partial Public Class ClubRaffleMain
     Private Sub BingoPrizeListMenu_Click(sender As Object, e As EventArgs) _
 Handles BingoPrizeListMenu1.Click, BingoPrizeListMenu2.Click, BingoPrizeListMenu3.Click, BingoPrizeListMenu4.Click, BingoPrizeListMenu5.Click, BingoPrizeListMenu6.Click, BingoPrizeListMenu7.Click, BingoPrizeListMenu8.Click, BingoPrizeListMenu9.Click, BingoPrizeListMenu10.Click
 
-        For Each Bingo_Menu As ToolStripMenuItem In BingoPrizesMenu.DropDownItems
-            Bingo_Menu.Checked = False
-            Bingo_Menu.Image = Nothing
+        For Each item As ToolStripMenuItem In BingoPrizesMenu.DropDownItems
+            item.Checked = False
+            item.Image = Nothing
         Next
         sender.Checked = True
         sender.Image = My.Resources.tick
@@ -89,7 +89,7 @@ Handles BingoPrizeListMenu1.Click, BingoPrizeListMenu2.Click, BingoPrizeListMenu
         frmBannerText.ShowDialog()
     End Sub
 
-    Private Sub frmClubRaffleMain_KeyDown(sender As Object, e As KeyEventArgs) _
+    Private Sub ClubRaffleMain_KeyDown(sender As Object, e As KeyEventArgs) _
         Handles MyBase.KeyDown
         ' KeyData includes modifiers, so Shift+Space or Ctrl+Space does not pause.
         If e.KeyData = Keys.Space Then

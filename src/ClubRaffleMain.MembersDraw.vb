@@ -84,8 +84,7 @@ Partial Public Class ClubRaffleMain
             badTicketAddtNum = Int(listofTickets.Count / (100 - badTicketAddtNum) * 100 - listofTickets.Count)
             If badTicketAddt = "" Then badTicketAddt = "Out Of Bounds"
             For i As Integer = 1 To badTicketAddtNum
-                line = badTicketAddt
-                listofTickets.Add(line.ToUpper)
+                listofTickets.Add(badTicketAddt.ToUpper)
             Next
         End If
 

@@ -6,10 +6,10 @@ Partial Public Class ClubRaffleMain
 
     Private Sub RunRaffle_Click(sender As Object, e As EventArgs) Handles RunRaffle.Click
         'dim local variables
-        Dim seqv As String = ""
-        Dim seqs As String = ""
-        Dim seqf As Integer = 0
-        Dim seqt As Integer
+        Dim seqColour As String = ""
+        Dim seqPrefix As String = ""
+        Dim seqStart As Integer = 0
+        Dim seqEnd As Integer
         ' Seeds the VB random generator from the system timer.
         Randomize()
         annimationOFF = False
@@ -102,21 +102,21 @@ Partial Public Class ClubRaffleMain
 
         'generate the ticket list
         For q As Integer = 1 To My.Settings.raffleTicketSeqs.Count - 1 Step 4
-            ' Sequences are stored four entries apiece starting at index 1: prefix, series, first
-            ' number, last number. Index 0 is skipped. Prefix "A", series "B" and 1 to 3 give "A
+            ' Sequences are stored four entries apiece starting at index 1: colour, prefix, first
+            ' number, last number. Index 0 is skipped. Colour "A", prefix "B" and 1 to 3 give "A
             ' B:1", "A B:2" and "A B:3".
-            seqv = My.Settings.raffleTicketSeqs(q)
-            seqs = My.Settings.raffleTicketSeqs(q + 1)
+            seqColour = My.Settings.raffleTicketSeqs(q)
+            seqPrefix = My.Settings.raffleTicketSeqs(q + 1)
             ' The first and last numbers must convert with CInt or the click fails. A first number
             ' above the last adds no tickets.
-            seqf = CInt(My.Settings.raffleTicketSeqs(q + 2))
-            seqt = CInt(My.Settings.raffleTicketSeqs(q + 3))
-            ' An empty prefix or series compares equal to Nothing, so it adds neither its text nor
+            seqStart = CInt(My.Settings.raffleTicketSeqs(q + 2))
+            seqEnd = CInt(My.Settings.raffleTicketSeqs(q + 3))
+            ' An empty colour or prefix compares equal to Nothing, so it adds neither its text nor
             ' its separator. With both empty, the ticket is just the number.
-            seqv = IIf(seqv = Nothing, "", seqv & " ")
-            seqs = IIf(seqs = Nothing, "", seqs & ":")
-            For t As Integer = seqf To seqt
-                listofTickets.Add(seqv & seqs & t.ToString)
+            seqColour = IIf(seqColour = Nothing, "", seqColour & " ")
+            seqPrefix = IIf(seqPrefix = Nothing, "", seqPrefix & ":")
+            For t As Integer = seqStart To seqEnd
+                listofTickets.Add(seqColour & seqPrefix & t.ToString)
             Next
         Next
 
@@ -166,13 +166,13 @@ Partial Public Class ClubRaffleMain
             If TypeOf loopControl Is ToolStripMenuItem AndAlso loopControl.Checked Then
                 AnnimationTheme = loopControl.Text
                 localDirectory = My.Application.Info.DirectoryPath & "\Themes\" & AnnimationTheme & "\"
-                Dim tmp As Integer = 1
+                Dim picNum As Integer = 1
                 ' Frames are counted from 1.png upward, and counting stops at the first missing
                 ' number. So 1, 2 and 4 give two frames.
                 While keepcounting = True
-                    If My.Computer.FileSystem.FileExists(localDirectory & tmp.ToString & ".png") Then
+                    If My.Computer.FileSystem.FileExists(localDirectory & picNum.ToString & ".png") Then
                         AnnimationPics += 1
-                        tmp += 1
+                        picNum += 1
                     Else
                         keepcounting = False
                     End If
@@ -217,16 +217,16 @@ Partial Public Class ClubRaffleMain
 
             ' A failed log write is caught, so the draw still starts.
             Try
-                Dim logp As New StreamWriter(auditlog, True)
-                logp.WriteLine("Raffle Draw Started at " & Now.ToString("dddd-MMMM-yyyy hh-mm-tt"))
-                logp.WriteLine("Tickets in draw: " & availTickets)
-                logp.WriteLine("Prizes in draw: " & availPrizes)
+                Dim auditWriter As New StreamWriter(auditlog, True)
+                auditWriter.WriteLine("Raffle Draw Started at " & Now.ToString("dddd-MMMM-yyyy hh-mm-tt"))
+                auditWriter.WriteLine("Tickets in draw: " & availTickets)
+                auditWriter.WriteLine("Prizes in draw: " & availPrizes)
 
                 ' Starts at 1, matching the prize count.
                 For q As Integer = 1 To listofPrizes.Count - 1
-                    logp.WriteLine("Prize " & q & ": " & listofPrizes(q))
+                    auditWriter.WriteLine("Prize " & q & ": " & listofPrizes(q))
                 Next
-                logp.Close()
+                auditWriter.Close()
             Catch ex As Exception
 
             End Try

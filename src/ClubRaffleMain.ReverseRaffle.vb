@@ -13,9 +13,9 @@ Partial Public Class ClubRaffleMain
     Private Sub RunReverseRaffle_Click(sender As System.Object, e As System.EventArgs) Handles RunReverseRaffle.Click
         'got prize list, ticket list, if info missing or settings are wrong a window must tell them this
 
-        Dim seqStart As String = ""
-        Dim seqEnd As String = ""
-        Dim seqNum As Integer = 0
+        Dim seqColour As String = ""
+        Dim seqPrefix As String = ""
+        Dim seqStart As Integer = 0
 
         'start random code generation
         Randomize()
@@ -58,27 +58,27 @@ Partial Public Class ClubRaffleMain
 
         'find out if entrants are to be read from the members master and load them up in the list if they are
         Dim MembersFileName As String = ""
-        Dim i, a, c, d As Integer
+        Dim i, a, c, seqEnd As Integer
         ' Only the exact text "True" selects ticket ranges. Any other value reads entrants from
         ' the member file.
         If My.Settings.reverseSettings(0) = "True" Then
-            ' Ranges are stored as groups of four starting at index 1: prefix, suffix, first
+            ' Ranges are stored as groups of four starting at index 1: colour, prefix, first
             ' number, last number. Index 0 is never read as part of a range.
             For a = 1 To My.Settings.reverseTicketSeqs.Count - 1 Step 4
-                seqStart = My.Settings.reverseTicketSeqs(a)
-                seqEnd = My.Settings.reverseTicketSeqs(a + 1)
-                seqNum = My.Settings.reverseTicketSeqs(a + 2)
-                d = My.Settings.reverseTicketSeqs(a + 3)
+                seqColour = My.Settings.reverseTicketSeqs(a)
+                seqPrefix = My.Settings.reverseTicketSeqs(a + 1)
+                seqStart = My.Settings.reverseTicketSeqs(a + 2)
+                seqEnd = My.Settings.reverseTicketSeqs(a + 3)
 
-                ' In VB an empty string compares equal to Nothing, so an empty or missing prefix
-                ' adds no separator. Prefix "A", suffix "B" and numbers 1 to 3 give "A B:1", "A
+                ' In VB an empty string compares equal to Nothing, so an empty or missing colour
+                ' adds no separator. Colour "A", prefix "B" and numbers 1 to 3 give "A B:1", "A
                 ' B:2", "A B:3". With both empty they give "1", "2", "3".
-                seqStart = IIf(seqStart = Nothing, "", seqStart + " ")
-                seqEnd = IIf(seqEnd = Nothing, "", seqEnd + ":")
+                seqColour = IIf(seqColour = Nothing, "", seqColour + " ")
+                seqPrefix = IIf(seqPrefix = Nothing, "", seqPrefix + ":")
 
                 ' If the first number is above the last, this range adds no tickets.
-                For c = seqNum To d
-                    listofTickets.Add(seqStart + seqEnd + c.ToString)
+                For c = seqStart To seqEnd
+                    listofTickets.Add(seqColour + seqPrefix + c.ToString)
                 Next
             Next
         Else

@@ -95,12 +95,12 @@ Partial Public Class ClubRaffleMain
             Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\Reports\")
         End If
         auditlog = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Club Raffle\audit.log"
-        Dim loglevel As New StreamWriter(auditlog, True)
-        loglevel.WriteLine("==============================")
+        Dim auditWriter As New StreamWriter(auditlog, True)
+        auditWriter.WriteLine("==============================")
         ' This format writes the weekday, month name, year and a 12-hour time with AM/PM. It has
         ' no day-of-month number.
-        loglevel.WriteLine("Club Raffle Version:   " & Application.ProductVersion & " Started at " & Now.ToString("dddd-MMMM-yyyy hh-mm-tt"))
-        loglevel.Close()
+        auditWriter.WriteLine("Club Raffle Version:   " & Application.ProductVersion & " Started at " & Now.ToString("dddd-MMMM-yyyy hh-mm-tt"))
+        auditWriter.Close()
     End Sub
 
     ' This sub displays the banner form in the MDI container.
@@ -144,10 +144,10 @@ Partial Public Class ClubRaffleMain
     End Sub
     Private Sub Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitMenu.Click
         'Exit action will log the exit, dispose the main menu form and close the application
-        Dim WriteLevel As New StreamWriter(auditlog, True)
-        WriteLevel.WriteLine("Club Raffle Version: " & Application.ProductVersion & " Exited at " & Now.ToString("dddd-MMMM-yyyy hh-mm-tt"))
-        WriteLevel.WriteLine("==============================")
-        WriteLevel.Close()
+        Dim auditWriter As New StreamWriter(auditlog, True)
+        auditWriter.WriteLine("Club Raffle Version: " & Application.ProductVersion & " Exited at " & Now.ToString("dddd-MMMM-yyyy hh-mm-tt"))
+        auditWriter.WriteLine("==============================")
+        auditWriter.Close()
         Me.Dispose()
         Application.Exit()
     End Sub
