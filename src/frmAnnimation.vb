@@ -4,7 +4,7 @@ Imports System.ComponentModel
 ''' frames, then hands control back to AnnimationTimer after the last frame.
 ''' </summary>
 Public Class frmAnnimation
-    Dim firstDrawn As Boolean
+    Dim isFirstDraw As Boolean
     Dim bw As BackgroundWorker = New BackgroundWorker()
 
     Public Sub New()
@@ -61,15 +61,15 @@ Public Class frmAnnimation
                 PictureBox1.Width = CInt(Me.Width * 0.8)
                 PictureBox1.Height = CInt(Me.Height * 0.8)
             Case 100
-                PictureBox1.Width = CInt(Me.Width)
-                PictureBox1.Height = CInt(Me.Height)
+                PictureBox1.Width = Me.Width
+                PictureBox1.Height = Me.Height
             Case Else
                 PictureBox1.Width = CInt(Me.Width * 0.6)
                 PictureBox1.Height = CInt(Me.Height * 0.6)
         End Select
 
         ' Makes the first tick after loading draw at once, without showing the control dialog.
-        firstDrawn = True
+        isFirstDraw = True
 
         ClubRaffleMain.reDrawTicket = False
 
@@ -90,8 +90,8 @@ Public Class frmAnnimation
                 PictureBox1.Width = CInt(Me.Width * 0.8)
                 PictureBox1.Height = CInt(Me.Height * 0.8)
             Case 100
-                PictureBox1.Width = CInt(Me.Width)
-                PictureBox1.Height = CInt(Me.Height)
+                PictureBox1.Width = Me.Width
+                PictureBox1.Height = Me.Height
             Case Else
                 PictureBox1.Width = CInt(Me.Width * 0.6)
                 PictureBox1.Height = CInt(Me.Height * 0.6)
@@ -108,7 +108,7 @@ Public Class frmAnnimation
         ' Stays off while the dialog and frames run. FrameTimer turns it back on after the last
         ' frame.
         AnnimationTimer.Enabled = False
-        If firstDrawn = False And ClubRaffleMain.useControl Then
+        If isFirstDraw = False And ClubRaffleMain.useControl Then
             If ClubRaffleMain.availPrizes = 0 Then
                 frmControl.Button1.Text = "DONE"
             Else
@@ -125,7 +125,7 @@ Public Class frmAnnimation
                 frmControl.ShowDialog()
             End If
         Else
-            firstDrawn = False
+            isFirstDraw = False
         End If
 
 
@@ -145,7 +145,7 @@ Public Class frmAnnimation
             ClubRaffleMain.PrizeOnOffer = ClubRaffleMain.PrizeOnOffer - ClubRaffleMain.PrizeDirection
             ClubRaffleMain.reDrawTicket = False
             Dim output As New IO.StreamWriter(ClubRaffleMain.auditlog, True)
-            output.WriteLine(CStr(Now) & " :Prize is being redrawn")
+            output.WriteLine(Now & " :Prize is being redrawn")
             output.Close()
         End If
 
@@ -268,16 +268,16 @@ Public Class frmAnnimation
             ' Every control on this form must be a PictureBox. Frames are named annimation1
             ' upward; the previous frame is hidden and the current one shown.
             For Each screenControl As PictureBox In Me.Controls
-                If ClubRaffleMain.AnnimationSeq > 1 And screenControl.Name = "annimation" & CStr(ClubRaffleMain.AnnimationSeq - 1) Then
+                If ClubRaffleMain.AnnimationSeq > 1 And screenControl.Name = "annimation" & ClubRaffleMain.AnnimationSeq - 1 Then
                     screenControl.Visible = False
                 End If
-                If screenControl.Name = "annimation" & CStr(ClubRaffleMain.AnnimationSeq) Then
+                If screenControl.Name = "annimation" & ClubRaffleMain.AnnimationSeq Then
                     screenControl.Visible = True
                 End If
             Next
             ' Sound files are named by frame number, such as 3.wav for frame 3.
-            If My.Computer.FileSystem.FileExists(ClubRaffleMain.localDirectory & CStr(ClubRaffleMain.AnnimationSeq) & ".wav") And ClubRaffleMain.useSounds Then
-                My.Computer.Audio.Play(ClubRaffleMain.localDirectory & CStr(ClubRaffleMain.AnnimationSeq) & ".wav",
+            If My.Computer.FileSystem.FileExists(ClubRaffleMain.localDirectory & ClubRaffleMain.AnnimationSeq & ".wav") And ClubRaffleMain.useSounds Then
+                My.Computer.Audio.Play(ClubRaffleMain.localDirectory & ClubRaffleMain.AnnimationSeq & ".wav",
                                 AudioPlayMode.Background)
             End If
         End If

@@ -71,9 +71,9 @@ Public Class frmBigBoard
             ' board shows 300. This must run before frmBigBoardXtra loads, since it numbers its
             ' tickets from bigboardTicks.
             If ClubRaffleMain.BigBoardXtra = True Then
-                Dim int1 As Integer = (tickRows * tickPerRow) - ClubRaffleMain.bigboardTicks
-                ClubRaffleMain.bigboardTicks += int1
-                ClubRaffleMain.bigboardXtraTicks -= int1
+                Dim emptySlots As Integer = (tickRows * tickPerRow) - ClubRaffleMain.bigboardTicks
+                ClubRaffleMain.bigboardTicks += emptySlots
+                ClubRaffleMain.bigboardXtraTicks -= emptySlots
             End If
 
         End If

@@ -21,7 +21,7 @@ Public Class frmBigBoardXtra
         ' Reads frmBigBoard's size and layout values, so the main board must already be loaded.
         Me.Size = New Size(frmAnnimation.Width + frmBigBoard.Width, ClubRaffleMain.BigBoardHeight - 2)
 
-        ' use the tickepercol and ticketperrow values gernaerated by the mainform
+        ' use the tickRows and tickPerRow values of frmBigBoard
         tickRows = frmBigBoard.tickRows
         ' Same rows and button size as the main board but twice the columns.
         tickPerRow = frmBigBoard.tickPerRow * 2

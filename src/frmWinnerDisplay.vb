@@ -22,21 +22,21 @@ Public Class frmWinnerDisplay
             ' Commas make the speech pause where the ticket has dashes.
             sToSpeak = "And the winner is," + Button1.Text.Replace("-", ",")
 
-            Dim sr As System.IO.StreamWriter = New System.IO.StreamWriter(ClubRaffleMain.auditlog, True)
-            sr.WriteLine(Now.ToString("dddd-dd-MMMM-yyyy hh-mm-tt") & "Winner of Prize " & ClubRaffleMain.PrizeOnOffer & " won by " & Button1.Text)
-            sr.Close()
+            Dim sw As System.IO.StreamWriter = New System.IO.StreamWriter(ClubRaffleMain.auditlog, True)
+            sw.WriteLine(Now.ToString("dddd-dd-MMMM-yyyy hh-mm-tt") & "Winner of Prize " & ClubRaffleMain.PrizeOnOffer & " won by " & Button1.Text)
+            sw.Close()
             ' Only prize 1 is kept as the major prize winner.
             If ClubRaffleMain.PrizeOnOffer = 1 Then
                 ClubRaffleMain.majorprizewinner = Button1.Text
             End If
-            Dim rrrs As System.IO.StreamWriter = New System.IO.StreamWriter(ClubRaffleMain.rptFile, True)
-            rrrs.WriteLine("Winner of Prize " & ClubRaffleMain.PrizeOnOffer & " won by " & Button1.Text)
-            rrrs.Close()
+            Dim rptOutput As System.IO.StreamWriter = New System.IO.StreamWriter(ClubRaffleMain.rptFile, True)
+            rptOutput.WriteLine("Winner of Prize " & ClubRaffleMain.PrizeOnOffer & " won by " & Button1.Text)
+            rptOutput.Close()
         Else
             sToSpeak = Button1.Text.Replace("-", ",") + ", is OUT"
-            Dim sr As System.IO.StreamWriter = New System.IO.StreamWriter(ClubRaffleMain.auditlog, True)
-            sr.WriteLine(Now & " : " & sToSpeak)
-            sr.Close()
+            Dim sw As System.IO.StreamWriter = New System.IO.StreamWriter(ClubRaffleMain.auditlog, True)
+            sw.WriteLine(Now & " : " & sToSpeak)
+            sw.Close()
         End If
 
         ' Fall back to the default font family if the button's family cannot build this size.

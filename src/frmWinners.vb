@@ -69,8 +69,8 @@ Public Class frmWinners
 Public Sub LoadPrizes(varPrizes As Integer)
 
         ' Fit the Text Font
-        Dim sizeF As New SizeF()
-        Dim varTextFaName As String
+        Dim varTextSize As New SizeF()
+        Dim varText As String
         Dim varFnt As Font
         Dim varg As Graphics
         Dim varSize As Single
@@ -91,15 +91,14 @@ Public Sub LoadPrizes(varPrizes As Integer)
         ' All prizes fit in one row here, so the form shrinks to one row. The freed height goes to
         ' the animation panel, which moves up by the same amount.
         If varPrizes <= My.Settings.winnerCols Then
-            Dim varisDraw As Single
+            Dim varOldHeight As Single
             ' This holds the height before the shrink, and the difference is the freed height.
-            varisDraw = FlowLayoutPanel1.Height
+            varOldHeight = FlowLayoutPanel1.Height
             PictureBox1.Height = PrizePanel1.Height
-            PrizePanel1.Height = PrizePanel1.Height
             FlowLayoutPanel1.Height = PrizePanel1.Height
             Me.Height = PrizePanel1.Height
-            ClubRaffleMain.AnnimationHeight += varisDraw - FlowLayoutPanel1.Height
-            ClubRaffleMain.AnnimationPoint = New Point(ClubRaffleMain.AnnimationPoint.X, ClubRaffleMain.AnnimationPoint.Y - (varisDraw - FlowLayoutPanel1.Height))
+            ClubRaffleMain.AnnimationHeight += varOldHeight - FlowLayoutPanel1.Height
+            ClubRaffleMain.AnnimationPoint = New Point(ClubRaffleMain.AnnimationPoint.X, ClubRaffleMain.AnnimationPoint.Y - (varOldHeight - FlowLayoutPanel1.Height))
             ClubRaffleMain.ImagePanelPoint = New Point(ClubRaffleMain.ImagePanelPoint.X, ClubRaffleMain.AnnimationPoint.Y)
             If frmAnnimation.Visible Then
                 frmAnnimation.Location = ClubRaffleMain.AnnimationPoint
@@ -122,26 +121,26 @@ Public Sub LoadPrizes(varPrizes As Integer)
         Prize1.Text = ClubRaffleMain.listofPrizes(1)
 
         ' Fit the Text Font
-        varTextFaName = Prize1.Text
+        varText = Prize1.Text
         varg = Prize1.CreateGraphics
         ' The font grows from 4pt in quarter-point steps until it is 10px short of the box height,
         ' or reaches 100pt. It then steps back once and shrinks until the text fits 15px inside
         ' the box width. It never goes below 4pt, and AutoEllipsis trims anything still too wide.
         varSize = 4
         varFnt = New Font(Prize1.Font.FontFamily, varSize)
-        sizeF = varg.MeasureString(varTextFaName, varFnt)
-        Do Until sizeF.Height >= Prize1.Height - 10 Or varSize >= 100
+        varTextSize = varg.MeasureString(varText, varFnt)
+        Do Until varTextSize.Height >= Prize1.Height - 10 Or varSize >= 100
             varSize += 0.25
             varFnt.Dispose()
             varFnt = New Font(Prize1.Font.FontFamily, varSize)
-            sizeF = varg.MeasureString(varTextFaName, varFnt)
+            varTextSize = varg.MeasureString(varText, varFnt)
         Loop
         varSize -= 0.25
-        Do Until sizeF.Width <= Prize1.Width - 15 Or varSize <= 4
+        Do Until varTextSize.Width <= Prize1.Width - 15 Or varSize <= 4
             varSize -= 0.25
             varFnt.Dispose()
             varFnt = New Font(Prize1.Font.FontFamily, varSize)
-            sizeF = varg.MeasureString(varTextFaName, varFnt)
+            varTextSize = varg.MeasureString(varText, varFnt)
         Loop
         varFnt.Dispose()
         varg.Dispose()
@@ -185,23 +184,23 @@ Public Sub LoadPrizes(varPrizes As Integer)
             varPrizeText.UseVisualStyleBackColor = Prize1.UseVisualStyleBackColor
             varPrizeText.Enabled = Prize1.Enabled
             ' Fit the Text Font
-            varTextFaName = varPrizeText.Text
+            varText = varPrizeText.Text
             varg = varPrizeText.CreateGraphics
             varSize = 4
             varFnt = New Font(varPrizeText.Font.FontFamily, varSize)
-            sizeF = varg.MeasureString(varTextFaName, varFnt)
-            Do Until sizeF.Height >= varPrizeText.Height - 10 Or varSize >= 100
+            varTextSize = varg.MeasureString(varText, varFnt)
+            Do Until varTextSize.Height >= varPrizeText.Height - 10 Or varSize >= 100
                 varSize += 0.25
                 varFnt.Dispose()
                 varFnt = New Font(varPrizeText.Font.FontFamily, varSize)
-                sizeF = varg.MeasureString(varTextFaName, varFnt)
+                varTextSize = varg.MeasureString(varText, varFnt)
             Loop
             varSize -= 0.25
-            Do Until sizeF.Width <= varPrizeText.Width - 15 Or varSize <= 4
+            Do Until varTextSize.Width <= varPrizeText.Width - 15 Or varSize <= 4
                 varSize -= 0.25
                 varFnt.Dispose()
                 varFnt = New Font(varPrizeText.Font.FontFamily, varSize)
-                sizeF = varg.MeasureString(varTextFaName, varFnt)
+                varTextSize = varg.MeasureString(varText, varFnt)
             Loop
             varFnt.Dispose()
             varg.Dispose()
@@ -289,8 +288,8 @@ Public Sub LoadPrizes(varPrizes As Integer)
     Public Sub showWinner(prizeWinner As String, prizeNumber As Integer)
 
         ' Fit the Text Font
-        Dim sizeF As New SizeF()
-        Dim varTextFaName As String
+        Dim varTextSize As New SizeF()
+        Dim varText As String
         Dim varFnt As Font
         Dim varg As Graphics
         Dim varSize As Single
@@ -301,25 +300,25 @@ Public Sub LoadPrizes(varPrizes As Integer)
         varControls(0).Text = prizeWinner
 
         ' Fit the Text Font
-        varTextFaName = varControls(0).Text
+        varText = varControls(0).Text
         varg = varControls(0).CreateGraphics
         ' Winner names start at 1pt and may shrink down to 1pt, unlike prize text, which stays at
         ' 4pt or more.
         varSize = 1
         varFnt = New Font(varControls(0).Font.FontFamily, varSize)
-        sizeF = varg.MeasureString(varTextFaName, varFnt)
-        Do Until sizeF.Height >= varControls(0).Height - 10 Or varSize >= 100
+        varTextSize = varg.MeasureString(varText, varFnt)
+        Do Until varTextSize.Height >= varControls(0).Height - 10 Or varSize >= 100
             varSize += 0.25
             varFnt.Dispose()
             varFnt = New Font(varControls(0).Font.FontFamily, varSize)
-            sizeF = varg.MeasureString(varTextFaName, varFnt)
+            varTextSize = varg.MeasureString(varText, varFnt)
         Loop
         varSize -= 0.25
-        Do Until sizeF.Width <= varControls(0).Width - 15 Or varSize <= 1
+        Do Until varTextSize.Width <= varControls(0).Width - 15 Or varSize <= 1
             varSize -= 0.25
             varFnt.Dispose()
             varFnt = New Font(varControls(0).Font.FontFamily, varSize)
-            sizeF = varg.MeasureString(varTextFaName, varFnt)
+            varTextSize = varg.MeasureString(varText, varFnt)
         Loop
         varFnt.Dispose()
         varg.Dispose()
