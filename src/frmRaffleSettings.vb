@@ -7,7 +7,7 @@ Public Class frmRaffleSettings
         Dispose()
     End Sub
 
-    Private Sub NumericUpDown5_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles NumberOfTicketSeq.ValueChanged
+    Private Sub NumberOfTicketSeq_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles NumberOfTicketSeq.ValueChanged
         ' Rows are removed from the highest down and added as the next number up until the count
         ' matches, so the names stay numbered 1..N with no gaps for Save's lookups.
         If allLoaded Then
@@ -62,9 +62,9 @@ Public Class frmRaffleSettings
             ' sequence: colour, prefix, start, end at (z*4)-3 to z*4. Sequence 2, for example,
             ' sits at indices 5, 6, 7 and 8.
             colour.Text = My.Settings.raffleTicketSeqs.Item((z * 4) - 3)
-            prefix.Text = My.Settings.raffleTicketSeqs.Item((z * 4) - 2).ToString
-            start.Value = CDec(My.Settings.raffleTicketSeqs.Item((z * 4) - 1).ToString)
-            fin.Value = CDec(My.Settings.raffleTicketSeqs.Item((z * 4)).ToString)
+            prefix.Text = My.Settings.raffleTicketSeqs.Item((z * 4) - 2)
+            start.Value = CDec(My.Settings.raffleTicketSeqs.Item((z * 4) - 1))
+            fin.Value = CDec(My.Settings.raffleTicketSeqs.Item((z * 4)))
         End If
 
         TicketLayoutPanel.Controls.Add(colour)
@@ -96,7 +96,7 @@ Public Class frmRaffleSettings
     ''' checks pass.
     ''' </summary>
     Private Sub SaveTextList_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveTextList.Click
-        Dim listDuplicateTickets As New List(Of String), keepGoing As Boolean = True, selectedcol As String = "", selectedpre As String = "", selectedstart As Integer = 0, selectedend As Integer = 0
+        Dim listDistinctTickets As New List(Of String), keepGoing As Boolean = True, selectedcol As String = "", selectedpre As String = "", selectedstart As Integer = 0, selectedend As Integer = 0
         passedValidation = True
         frmProgress.Show()
         With frmProgress
@@ -107,32 +107,32 @@ Public Class frmRaffleSettings
         listTickets.Clear()
 
         For i = 1 To NumberOfTicketSeq.Value
-            Dim col1 = Me.Controls.Find("Colour" & CStr(i), True)
-            If col1.Length > 0 AndAlso TypeOf col1(0) Is ComboBox Then
-                Dim colourBox As ComboBox = DirectCast(col1(0), ComboBox)
+            Dim colourFound = Me.Controls.Find("Colour" & i, True)
+            If colourFound.Length > 0 AndAlso TypeOf colourFound(0) Is ComboBox Then
+                Dim colourBox As ComboBox = DirectCast(colourFound(0), ComboBox)
                 selectedcol = colourBox.Text
             End If
 
-            Dim pre1 = Me.Controls.Find("Prefix" & CStr(i), True)
-            If pre1.Length > 0 AndAlso TypeOf pre1(0) Is MaskedTextBox Then
-                Dim prefixBox As MaskedTextBox = DirectCast(pre1(0), MaskedTextBox)
+            Dim prefixFound = Me.Controls.Find("Prefix" & i, True)
+            If prefixFound.Length > 0 AndAlso TypeOf prefixFound(0) Is MaskedTextBox Then
+                Dim prefixBox As MaskedTextBox = DirectCast(prefixFound(0), MaskedTextBox)
                 selectedpre = prefixBox.Text
             End If
 
-            Dim startFound = Me.Controls.Find("Start" & CStr(i), True)
+            Dim startFound = Me.Controls.Find("Start" & i, True)
             If startFound.Length > 0 AndAlso TypeOf startFound(0) Is NumericUpDown Then
                 Dim startBox As NumericUpDown = DirectCast(startFound(0), NumericUpDown)
                 selectedstart = Convert.ToInt32(startBox.Value)
             End If
 
-            Dim endFound = Me.Controls.Find("End" & CStr(i), True)
+            Dim endFound = Me.Controls.Find("End" & i, True)
             If endFound.Length > 0 AndAlso TypeOf endFound(0) Is NumericUpDown Then
                 Dim endBox As NumericUpDown = DirectCast(endFound(0), NumericUpDown)
                 selectedend = Convert.ToInt32(endBox.Value)
             End If
 
             If selectedstart > selectedend Then
-                errMsg = "Your ticket sequence " & CStr(i) & " is invalid as the start number is greater than your end number"
+                errMsg = "Your ticket sequence " & i & " is invalid as the start number is greater than your end number"
                 errMsgType = "Sequence Error"
                 passedValidation = False
             Else
@@ -163,8 +163,8 @@ Public Class frmRaffleSettings
         ' Duplicates can only come from overlapping sequences, so the check is skipped when there
         ' is one sequence.
         If passedValidation And NumberOfTicketSeq.Value > 1 Then
-            listDuplicateTickets.AddRange(listTickets.Distinct)
-            If listDuplicateTickets.Count < listTickets.Count Then
+            listDistinctTickets.AddRange(listTickets.Distinct)
+            If listDistinctTickets.Count < listTickets.Count Then
                 errMsg = "You have duplicate tickets defined. Please check to ensure each ticket range is unique"
                 errMsgType = "Duplicate Ticket Error"
                 passedValidation = False
@@ -229,28 +229,28 @@ Public Class frmRaffleSettings
                 .Button1.Enabled = True
             End With
             For i = 1 To TotalNumberOfTicketSeq
-                Dim col1 = Me.Controls.Find("Colour" & CStr(i), True)
-                If col1.Length > 0 Then
-                    If TypeOf col1(0) Is ComboBox Then
-                        Dim colourBox As ComboBox = DirectCast(col1(0), ComboBox)
+                Dim colourFound = Me.Controls.Find("Colour" & i, True)
+                If colourFound.Length > 0 Then
+                    If TypeOf colourFound(0) Is ComboBox Then
+                        Dim colourBox As ComboBox = DirectCast(colourFound(0), ComboBox)
                         listTickets.Insert(((i * 4) - 3), colourBox.Text)
                     End If
                 End If
-                Dim pre1 = Me.Controls.Find("Prefix" & CStr(i), True)
-                If pre1.Length > 0 Then
-                    If TypeOf pre1(0) Is MaskedTextBox Then
-                        Dim prefixBox As MaskedTextBox = DirectCast(pre1(0), MaskedTextBox)
+                Dim prefixFound = Me.Controls.Find("Prefix" & i, True)
+                If prefixFound.Length > 0 Then
+                    If TypeOf prefixFound(0) Is MaskedTextBox Then
+                        Dim prefixBox As MaskedTextBox = DirectCast(prefixFound(0), MaskedTextBox)
                         listTickets.Insert(((i * 4) - 2), prefixBox.Text)
                     End If
                 End If
-                Dim startFound = Me.Controls.Find("Start" & CStr(i), True)
+                Dim startFound = Me.Controls.Find("Start" & i, True)
                 If startFound.Length > 0 Then
                     If TypeOf startFound(0) Is NumericUpDown Then
                         Dim startBox As NumericUpDown = DirectCast(startFound(0), NumericUpDown)
                         listTickets.Insert(((i * 4) - 1), startBox.Value.ToString)
                     End If
                 End If
-                Dim endFound = Me.Controls.Find("End" & CStr(i), True)
+                Dim endFound = Me.Controls.Find("End" & i, True)
                 If endFound.Length > 0 Then
                     If TypeOf endFound(0) Is NumericUpDown Then
                         Dim endBox As NumericUpDown = DirectCast(endFound(0), NumericUpDown)
@@ -302,7 +302,7 @@ Public Class frmRaffleSettings
             CheckBox9.Checked = CBool(My.Settings.raffleSettings.Item(13))
         End If
 
-        Dim num As Integer = 1
+        Dim seqCount As Integer = 1
         If My.Settings.raffleTicketSeqs.Item(0) = "Empty" Then
             Colour1.Text = ""
             Prefix1.Text = ""
@@ -316,17 +316,17 @@ Public Class frmRaffleSettings
             End1.Value = CDec(My.Settings.raffleTicketSeqs.Item(4))
             ' One marker entry plus four per sequence, so 9 entries give (9 - 1) / 4 = 2
             ' sequences.
-            num = CInt((My.Settings.raffleTicketSeqs.Count - 1) / 4)
-            If num > 1 Then
+            seqCount = CInt((My.Settings.raffleTicketSeqs.Count - 1) / 4)
+            If seqCount > 1 Then
                 ' Only the rows restored here take saved values; rows the user adds later get the
                 ' defaults.
                 loadfromsettings = True
-                For x = 2 To num
+                For x = 2 To seqCount
                     addSeq(x)
                 Next
                 loadfromsettings = False
             End If
-            NumberOfTicketSeq.Value = num
+            NumberOfTicketSeq.Value = seqCount
         End If
         ' Set last so that setting NumberOfTicketSeq above does not fire the change handler and
         ' add rows a second time.

@@ -6,7 +6,6 @@ Public Class frmReport
     Dim prtPrizes As String
     Dim prtWinners As String
     Dim prtPageNo As String
-    Dim prtTotPages As Integer
     Dim prtLineStart As Integer
 
     Private Sub CancelTextList_Click(sender As Object, e As EventArgs) Handles CancelTextList.Click
@@ -87,7 +86,7 @@ Public Class frmReport
         Dim prize As String = ""
         Dim winner As String = ""
         Dim lineIn As String = ""
-        Dim PrevWinner As String = ""
+        Dim prevPrize As String = ""
 
         TicketBox.Height = 352
         PrizeBox.Height = 352
@@ -132,13 +131,13 @@ Public Class frmReport
                         ' The prize name is the text from position 10 up to "won by". If it
                         ' matches the previous winner line's prize, the same prize was drawn
                         ' again, so a "Prize was redrawn" marker goes before the new winner.
-                        If lineIn.Substring(10, lineIn.IndexOf("won by") - 10) = PrevWinner Then
+                        If lineIn.Substring(10, lineIn.IndexOf("won by") - 10) = prevPrize Then
                             winner += "Prize was redrawn" & vbCrLf
                             winner += lineIn.Substring(10, lineIn.Length - 10) & vbCrLf
                         Else
                             winner += lineIn.Substring(10, lineIn.Length - 10) & vbCrLf
                         End If
-                        PrevWinner = lineIn.Substring(10, lineIn.IndexOf("won by") - 10)
+                        prevPrize = lineIn.Substring(10, lineIn.IndexOf("won by") - 10)
                     ElseIf lineIn.Substring(0, 10) = "Draw Ended" Then
                         drawEnd.Text = lineIn.Substring(11, lineIn.Length - 11)
                     End If
@@ -197,12 +196,10 @@ Public Class frmReport
             Dim numPages() As Integer = {numTickPages, numPrzPages, numWinPages}
             ' Starting at Integer.MinValue lets any count win; with three non-negative counts, the
             ' result is at least 0.
-            Dim maxPages As Integer = Integer.MinValue
-            Dim totPages As Integer
+            Dim totPages As Integer = Integer.MinValue
             For Each pages As Integer In numPages
-                maxPages = Math.Max(maxPages, pages)
+                totPages = Math.Max(totPages, pages)
             Next
-            totPages = maxPages
 
             ' prtLineStart carries over between pages, so each page picks up where the last one
             ' stopped.
@@ -233,36 +230,35 @@ Public Class frmReport
     End Sub
 
     Private Sub PrintDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim testSelectedSize As System.Drawing.Printing.PaperSize
+        Dim paperSize As System.Drawing.Printing.PaperSize
         'The size of the paper
-        testSelectedSize = PrintDocument1.DefaultPageSettings.PaperSize
+        paperSize = PrintDocument1.DefaultPageSettings.PaperSize
         ' PaperSize is in hundredths of an inch, the same unit the page graphics use by default.
         ' The page number therefore sits 0.8 inch above the bottom edge.
-        Dim paperWidth As Single = testSelectedSize.Width
-        Dim paperHeight As Single = testSelectedSize.Height
+        Dim paperHeight As Single = paperSize.Height
 
         ' Print positions copy the form layout shifted 50 units right. For example, the logo is at
         ' 12 on the form and 62 on paper, and the licence label is at 232 on the form and 282 on
         ' paper.
-        Dim rec1 As Rectangle = New Rectangle(62, 12, 203, 91)
+        Dim logoRect As Rectangle = New Rectangle(62, 12, 203, 91)
         'Outline the logo area
-        e.Graphics.DrawRectangle(Pens.Aqua, rec1)
+        e.Graphics.DrawRectangle(Pens.Aqua, logoRect)
         'Print the logo
-        e.Graphics.DrawImage(My.Resources.V3Logo, rec1)
+        e.Graphics.DrawImage(My.Resources.V3Logo, logoRect)
 
         'Draw the single line rectangle
-        Dim rec7 As Rectangle = New Rectangle(62, 120, 705, 27)
-        e.Graphics.DrawRectangle(Pens.Black, rec7)
+        Dim headingRect As Rectangle = New Rectangle(62, 120, 705, 27)
+        e.Graphics.DrawRectangle(Pens.Black, headingRect)
 
         'Start Date and draw type
-        Dim rec8 As Rectangle = New Rectangle(62, 147, 157, 31)
-        e.Graphics.DrawRectangle(Pens.Black, rec8)
-        Dim rec9 As Rectangle = New Rectangle(219, 147, 274, 31)
-        e.Graphics.DrawRectangle(Pens.Black, rec9)
+        Dim drawTypeRect As Rectangle = New Rectangle(62, 147, 157, 31)
+        e.Graphics.DrawRectangle(Pens.Black, drawTypeRect)
+        Dim startRect As Rectangle = New Rectangle(219, 147, 274, 31)
+        e.Graphics.DrawRectangle(Pens.Black, startRect)
 
         'End Date
-        Dim rec10 As Rectangle = New Rectangle(493, 147, 274, 31)
-        e.Graphics.DrawRectangle(Pens.Black, rec10)
+        Dim endRect As Rectangle = New Rectangle(493, 147, 274, 31)
+        e.Graphics.DrawRectangle(Pens.Black, endRect)
 
         'Print the licence type, version and company
         e.Graphics.DrawString(Label6.Text, Label6.Font, Brushes.Black, 282, 55)

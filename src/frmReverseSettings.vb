@@ -87,9 +87,9 @@ Public Class frmReverseSettings
             ' prefix at z*4-2, start at z*4-1 and end at z*4. For example, sequence 2 uses slots
             ' 5, 6, 7 and 8.
             zColour.Text = My.Settings.reverseTicketSeqs(z * 4 - 3)
-            zPrefix.Text = My.Settings.reverseTicketSeqs(z * 4 - 2).ToString
-            zStart.Value = My.Settings.reverseTicketSeqs(z * 4 - 1).ToString
-            zEnd.Value = My.Settings.reverseTicketSeqs(z * 4).ToString
+            zPrefix.Text = My.Settings.reverseTicketSeqs(z * 4 - 2)
+            zStart.Value = My.Settings.reverseTicketSeqs(z * 4 - 1)
+            zEnd.Value = My.Settings.reverseTicketSeqs(z * 4)
         End If
 
         TicketLayoutPanel.Controls.Add(zColour)
@@ -128,7 +128,7 @@ Public Class frmReverseSettings
             If My.Settings.reverseSettings(0) = "True" Then
                 btnTickets.Checked = True
 
-                Dim _Tickets As Integer = 1
+                Dim _SeqCount As Integer = 1
 
                 If My.Settings.reverseTicketSeqs(0) = "Empty" Then 'ensures no errors due to no saved settings
 
@@ -139,25 +139,25 @@ Public Class frmReverseSettings
                     NumberOfTicketSeq.Value = 1
 
                 Else
-                    Colour1.Text = My.Settings.reverseTicketSeqs(1).ToString
+                    Colour1.Text = My.Settings.reverseTicketSeqs(1)
                     Prefix1.Text = My.Settings.reverseTicketSeqs(2)
                     Start1.Value = My.Settings.reverseTicketSeqs(3)
                     End1.Value = My.Settings.reverseTicketSeqs(4)
 
                     ' One placeholder plus four entries per sequence. For example, 9 entries gives
                     ' (9-1)/4 = 2 sequences.
-                    _Tickets = ((My.Settings.reverseTicketSeqs.Count - 1) / 4)
+                    _SeqCount = ((My.Settings.reverseTicketSeqs.Count - 1) / 4)
 
-                    If _Tickets > 1 Then
+                    If _SeqCount > 1 Then
                         loadfromsettings = True
-                        For i As Integer = 2 To _Tickets
+                        For i As Integer = 2 To _SeqCount
                             Call addSeq(i)
                         Next
                         loadfromsettings = False
                     End If
                     ' allLoaded is still False here, so ValueChanged does not add or remove rows.
                     ' This only brings the spinner in line with the rows already built above.
-                    NumberOfTicketSeq.Value = _Tickets
+                    NumberOfTicketSeq.Value = _SeqCount
 
                 End If
 
@@ -241,7 +241,6 @@ Public Class frmReverseSettings
     End Sub
 
     Private Sub SaveTextList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveTextList.Click
-        Dim _newSeqList As New List(Of String)
         Dim _doOnce As Boolean = True
         Dim d_Colour As String = ""
         Dim d_Prefix As String = ""

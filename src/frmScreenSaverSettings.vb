@@ -34,25 +34,24 @@ Public Class frmScreenSaverSettings
     ''' <summary>
     ''' Closing here writes nothing, so saved settings stay as they were.
     ''' </summary>
-    Private Sub WelcomeSettingsCancel_Click(sender As Object, e As EventArgs) Handles ScreenSaverSettingsCancel.Click
+    Private Sub ScreenSaverSettingsCancel_Click(sender As Object, e As EventArgs) Handles ScreenSaverSettingsCancel.Click
         Me.Close() ' under Mono only Close gives the other windows back their input
         Me.Dispose()
     End Sub
 
     Private Sub ScreenSaverBackColour_Click(sender As Object, e As EventArgs) Handles ScreenSaverBackColour.Click
-        Dim sc = ColorDialog1.ShowDialog()
-        If sc <> System.Windows.Forms.DialogResult.Cancel Then
+        If ColorDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.Cancel Then
             SampleColour.BackColor = ColorDialog1.Color
         End If
     End Sub
 
     Private Sub ScreenSaverFolderSelectBtn_Click(sender As Object, e As EventArgs) Handles ScreenSaverFolderSelectBtn.Click
-        Dim OSS As New FolderBrowserDialog
-        OSS.RootFolder = Environment.SpecialFolder.Desktop
-        OSS.SelectedPath = "C:\"
-        OSS.Description = "Select folder containing your advertising image files (*.jpg,*.png,*.bmp)"
-        If OSS.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ImageFilePath.Text = OSS.SelectedPath
+        Dim dlg As New FolderBrowserDialog
+        dlg.RootFolder = Environment.SpecialFolder.Desktop
+        dlg.SelectedPath = "C:\"
+        dlg.Description = "Select folder containing your advertising image files (*.jpg,*.png,*.bmp)"
+        If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            ImageFilePath.Text = dlg.SelectedPath
         End If
     End Sub
     Private Sub ScreenSaverSettingsSave_Click(sender As Object, e As EventArgs) Handles ScreenSaverSettingsSave.Click

@@ -1,7 +1,7 @@
 Public Class frmSponsorSettings
 
     ' Cancel button
-    Private Sub CancelTextList_Click(sender As Object, e As EventArgs) Handles AdvertisingPanelCancel.Click
+    Private Sub AdvertisingPanelCancel_Click(sender As Object, e As EventArgs) Handles AdvertisingPanelCancel.Click
         ' Nothing reaches My.Settings before Save, so closing here discards every edit.
         Me.Close() ' under Mono only Close gives the other windows back their input
         Me.Dispose()

@@ -10,9 +10,7 @@ Public Class frmWelcomeSettings
 
 
         If ImageFileBrowser.ShowDialog() = DialogResult.OK Then
-            Dim ImageFile As String
-            ImageFile = ImageFileBrowser.FileName
-            ImageFilePath.Text = ImageFile
+            ImageFilePath.Text = ImageFileBrowser.FileName
         End If
     End Sub
 
@@ -66,18 +64,17 @@ Public Class frmWelcomeSettings
         On Error Resume Next
         ImageFilePath.Text = My.Settings.welcomeImage
         SampleColour.BackColor = My.Settings.welcomeColour
-        ' The % is VB's Integer type suffix, so 20% is just 20. Any other stored value selects 60,
-        ' not the designer's default of 20.
+        ' Any other stored value selects 60, not the designer's default of 20.
         Select Case My.Settings.welcomeSize
-            Case 20%
+            Case 20
                 Image20perBtn.Checked = True
-            Case 40%
+            Case 40
                 Image40perBtn.Checked = True
-            Case 60%
+            Case 60
                 Image60perBtn.Checked = True
-            Case 80%
+            Case 80
                 Image80perBtn.Checked = True
-            Case 100%
+            Case 100
                 Image100perBtn.Checked = True
             Case Else
                 Image60perBtn.Checked = True
