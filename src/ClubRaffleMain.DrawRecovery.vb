@@ -103,7 +103,7 @@ Handles BingoPrizeListMenu1.Click, BingoPrizeListMenu2.Click, BingoPrizeListMenu
     End Sub
 
     Private Sub drawRecovery(ByVal drawType As String)
-        'Called with a drwatype of "Reverse" or "" and repopulates boards and warwinners and prizes won lists
+        'Called with a draw type of "Raffle", "Member" or "Reverse" and repopulates boards and winners and prizes won lists
         'closes countdown form
         frmCountdown.Close()
 

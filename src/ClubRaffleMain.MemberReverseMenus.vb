@@ -9,9 +9,8 @@ Partial Class ClubRaffleMain
     Private Sub checkMemberPrizeLists(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles MembersDrawMenu.Paint
         MemberPrizeListMenu1.Text = My.Settings.setPrizeList1(0)
         ' Index 0 of each setPrizeListN is the label. A list whose label is exactly "Empty" is
-        ' hidden, but its text is still set. IIf returns Object, so CBool turns the result back
-        ' into a Boolean for Visible.
-        MemberPrizeListMenu1.Visible = CBool(IIf(My.Settings.setPrizeList1(0) = "Empty", False, True))
+        ' hidden, but its text is still set.
+        MemberPrizeListMenu1.Visible = IIf(My.Settings.setPrizeList1(0) = "Empty", False, True)
         ' The prize flag is reset to "No" before the ten checks, so it ends as "GoodToGo" only if
         ' memberPrizeChecked names one of these ten items. A saved name that matches none leaves
         ' the draw disabled.
@@ -24,63 +23,63 @@ Partial Class ClubRaffleMain
             My.Settings.memberReady(0) = "GoodToGo"
         End If
         MemberPrizeListMenu2.Text = My.Settings.setPrizeList2(0)
-        MemberPrizeListMenu2.Visible = CBool(IIf(My.Settings.setPrizeList2(0) = "Empty", False, True))
+        MemberPrizeListMenu2.Visible = IIf(My.Settings.setPrizeList2(0) = "Empty", False, True)
         If My.Settings.memberPrizeChecked = "MemberPrizeListMenu2" Then
             MemberPrizeListMenu2.Checked = True
             MemberPrizeListMenu2.Image = My.Resources.tick
             My.Settings.memberReady(0) = "GoodToGo"
         End If
         MemberPrizeListMenu3.Text = My.Settings.setPrizeList3(0)
-        MemberPrizeListMenu3.Visible = CBool(IIf(My.Settings.setPrizeList3(0) = "Empty", False, True))
+        MemberPrizeListMenu3.Visible = IIf(My.Settings.setPrizeList3(0) = "Empty", False, True)
         If My.Settings.memberPrizeChecked = "MemberPrizeListMenu3" Then
             MemberPrizeListMenu3.Checked = True
             MemberPrizeListMenu3.Image = My.Resources.tick
             My.Settings.memberReady(0) = "GoodToGo"
         End If
         MemberPrizeListMenu4.Text = My.Settings.setPrizeList4(0)
-        MemberPrizeListMenu4.Visible = CBool(IIf(My.Settings.setPrizeList4(0) = "Empty", False, True))
+        MemberPrizeListMenu4.Visible = IIf(My.Settings.setPrizeList4(0) = "Empty", False, True)
         If My.Settings.memberPrizeChecked = "MemberPrizeListMenu4" Then
             MemberPrizeListMenu4.Checked = True
             MemberPrizeListMenu4.Image = My.Resources.tick
             My.Settings.memberReady(0) = "GoodToGo"
         End If
         MemberPrizeListMenu5.Text = My.Settings.setPrizeList5(0)
-        MemberPrizeListMenu5.Visible = CBool(IIf(My.Settings.setPrizeList5(0) = "Empty", False, True))
+        MemberPrizeListMenu5.Visible = IIf(My.Settings.setPrizeList5(0) = "Empty", False, True)
         If My.Settings.memberPrizeChecked = "MemberPrizeListMenu5" Then
             MemberPrizeListMenu5.Checked = True
             MemberPrizeListMenu5.Image = My.Resources.tick
             My.Settings.memberReady(0) = "GoodToGo"
         End If
         MemberPrizeListMenu6.Text = My.Settings.setPrizeList6(0)
-        MemberPrizeListMenu6.Visible = CBool(IIf(My.Settings.setPrizeList6(0) = "Empty", False, True))
+        MemberPrizeListMenu6.Visible = IIf(My.Settings.setPrizeList6(0) = "Empty", False, True)
         If My.Settings.memberPrizeChecked = "MemberPrizeListMenu6" Then
             MemberPrizeListMenu6.Checked = True
             MemberPrizeListMenu6.Image = My.Resources.tick
             My.Settings.memberReady(0) = "GoodToGo"
         End If
         MemberPrizeListMenu7.Text = My.Settings.setPrizeList7(0)
-        MemberPrizeListMenu7.Visible = CBool(IIf(My.Settings.setPrizeList7(0) = "Empty", False, True))
+        MemberPrizeListMenu7.Visible = IIf(My.Settings.setPrizeList7(0) = "Empty", False, True)
         If My.Settings.memberPrizeChecked = "MemberPrizeListMenu7" Then
             MemberPrizeListMenu7.Checked = True
             MemberPrizeListMenu7.Image = My.Resources.tick
             My.Settings.memberReady(0) = "GoodToGo"
         End If
         MemberPrizeListMenu8.Text = My.Settings.setPrizeList8(0)
-        MemberPrizeListMenu8.Visible = CBool(IIf(My.Settings.setPrizeList8(0) = "Empty", False, True))
+        MemberPrizeListMenu8.Visible = IIf(My.Settings.setPrizeList8(0) = "Empty", False, True)
         If My.Settings.memberPrizeChecked = "MemberPrizeListMenu8" Then
             MemberPrizeListMenu8.Checked = True
             MemberPrizeListMenu8.Image = My.Resources.tick
             My.Settings.memberReady(0) = "GoodToGo"
         End If
         MemberPrizeListMenu9.Text = My.Settings.setPrizeList9(0)
-        MemberPrizeListMenu9.Visible = CBool(IIf(My.Settings.setPrizeList9(0) = "Empty", False, True))
+        MemberPrizeListMenu9.Visible = IIf(My.Settings.setPrizeList9(0) = "Empty", False, True)
         If My.Settings.memberPrizeChecked = "MemberPrizeListMenu9" Then
             MemberPrizeListMenu9.Checked = True
             MemberPrizeListMenu9.Image = My.Resources.tick
             My.Settings.memberReady(0) = "GoodToGo"
         End If
         MemberPrizeListMenu10.Text = My.Settings.setPrizeList10(0)
-        MemberPrizeListMenu10.Visible = CBool(IIf(My.Settings.setPrizeList10(0) = "Empty", False, True))
+        MemberPrizeListMenu10.Visible = IIf(My.Settings.setPrizeList10(0) = "Empty", False, True)
         If My.Settings.memberPrizeChecked = "MemberPrizeListMenu10" Then
             MemberPrizeListMenu10.Checked = True
             MemberPrizeListMenu10.Image = My.Resources.tick
@@ -144,7 +143,7 @@ Partial Class ClubRaffleMain
     ''' </summary>
     Private Sub checkReversePrizeLists(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles ReverseRaffleMenu.Paint
         ReversePrizeListMenu1.Text = My.Settings.setPrizeList1(0)
-        ReversePrizeListMenu1.Visible = CBool(IIf(My.Settings.setPrizeList1(0) = "Empty", False, True))
+        ReversePrizeListMenu1.Visible = IIf(My.Settings.setPrizeList1(0) = "Empty", False, True)
         ' Reset before the ten checks, so only a reversePrizeChecked value naming one of these
         ' items sets it back to "GoodToGo".
         My.Settings.reverseReady(0) = "No"
@@ -154,63 +153,63 @@ Partial Class ClubRaffleMain
             My.Settings.reverseReady(0) = "GoodToGo"
         End If
         ReversePrizeListMenu2.Text = My.Settings.setPrizeList2(0)
-        ReversePrizeListMenu2.Visible = CBool(IIf(My.Settings.setPrizeList2(0) = "Empty", False, True))
+        ReversePrizeListMenu2.Visible = IIf(My.Settings.setPrizeList2(0) = "Empty", False, True)
         If My.Settings.reversePrizeChecked = "ReversePrizeListMenu2" Then
             ReversePrizeListMenu2.Checked = True
             ReversePrizeListMenu2.Image = My.Resources.tick
             My.Settings.reverseReady(0) = "GoodToGo"
         End If
         ReversePrizeListMenu3.Text = My.Settings.setPrizeList3(0)
-        ReversePrizeListMenu3.Visible = CBool(IIf(My.Settings.setPrizeList3(0) = "Empty", False, True))
+        ReversePrizeListMenu3.Visible = IIf(My.Settings.setPrizeList3(0) = "Empty", False, True)
         If My.Settings.reversePrizeChecked = "ReversePrizeListMenu3" Then
             ReversePrizeListMenu3.Checked = True
             ReversePrizeListMenu3.Image = My.Resources.tick
             My.Settings.reverseReady(0) = "GoodToGo"
         End If
         ReversePrizeListMenu4.Text = My.Settings.setPrizeList4(0)
-        ReversePrizeListMenu4.Visible = CBool(IIf(My.Settings.setPrizeList4(0) = "Empty", False, True))
+        ReversePrizeListMenu4.Visible = IIf(My.Settings.setPrizeList4(0) = "Empty", False, True)
         If My.Settings.reversePrizeChecked = "ReversePrizeListMenu4" Then
             ReversePrizeListMenu4.Checked = True
             ReversePrizeListMenu4.Image = My.Resources.tick
             My.Settings.reverseReady(0) = "GoodToGo"
         End If
         ReversePrizeListMenu5.Text = My.Settings.setPrizeList5(0)
-        ReversePrizeListMenu5.Visible = CBool(IIf(My.Settings.setPrizeList5(0) = "Empty", False, True))
+        ReversePrizeListMenu5.Visible = IIf(My.Settings.setPrizeList5(0) = "Empty", False, True)
         If My.Settings.reversePrizeChecked = "ReversePrizeListMenu5" Then
             ReversePrizeListMenu5.Checked = True
             ReversePrizeListMenu5.Image = My.Resources.tick
             My.Settings.reverseReady(0) = "GoodToGo"
         End If
         ReversePrizeListMenu6.Text = My.Settings.setPrizeList6(0)
-        ReversePrizeListMenu6.Visible = CBool(IIf(My.Settings.setPrizeList6(0) = "Empty", False, True))
+        ReversePrizeListMenu6.Visible = IIf(My.Settings.setPrizeList6(0) = "Empty", False, True)
         If My.Settings.reversePrizeChecked = "ReversePrizeListMenu6" Then
             ReversePrizeListMenu6.Checked = True
             ReversePrizeListMenu6.Image = My.Resources.tick
             My.Settings.reverseReady(0) = "GoodToGo"
         End If
         ReversePrizeListMenu7.Text = My.Settings.setPrizeList7(0)
-        ReversePrizeListMenu7.Visible = CBool(IIf(My.Settings.setPrizeList7(0) = "Empty", False, True))
+        ReversePrizeListMenu7.Visible = IIf(My.Settings.setPrizeList7(0) = "Empty", False, True)
         If My.Settings.reversePrizeChecked = "ReversePrizeListMenu7" Then
             ReversePrizeListMenu7.Checked = True
             ReversePrizeListMenu7.Image = My.Resources.tick
             My.Settings.reverseReady(0) = "GoodToGo"
         End If
         ReversePrizeListMenu8.Text = My.Settings.setPrizeList8(0)
-        ReversePrizeListMenu8.Visible = CBool(IIf(My.Settings.setPrizeList8(0) = "Empty", False, True))
+        ReversePrizeListMenu8.Visible = IIf(My.Settings.setPrizeList8(0) = "Empty", False, True)
         If My.Settings.reversePrizeChecked = "ReversePrizeListMenu8" Then
             ReversePrizeListMenu8.Checked = True
             ReversePrizeListMenu8.Image = My.Resources.tick
             My.Settings.reverseReady(0) = "GoodToGo"
         End If
         ReversePrizeListMenu9.Text = My.Settings.setPrizeList9(0)
-        ReversePrizeListMenu9.Visible = CBool(IIf(My.Settings.setPrizeList9(0) = "Empty", False, True))
+        ReversePrizeListMenu9.Visible = IIf(My.Settings.setPrizeList9(0) = "Empty", False, True)
         If My.Settings.reversePrizeChecked = "ReversePrizeListMenu9" Then
             ReversePrizeListMenu9.Checked = True
             ReversePrizeListMenu9.Image = My.Resources.tick
             My.Settings.reverseReady(0) = "GoodToGo"
         End If
         ReversePrizeListMenu10.Text = My.Settings.setPrizeList10(0)
-        ReversePrizeListMenu10.Visible = CBool(IIf(My.Settings.setPrizeList10(0) = "Empty", False, True))
+        ReversePrizeListMenu10.Visible = IIf(My.Settings.setPrizeList10(0) = "Empty", False, True)
         If My.Settings.reversePrizeChecked = "ReversePrizeListMenu10" Then
             ReversePrizeListMenu10.Checked = True
             ReversePrizeListMenu10.Image = My.Resources.tick

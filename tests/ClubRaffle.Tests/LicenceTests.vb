@@ -34,7 +34,7 @@ Public Class LicenceTests
     End Sub
 
     ''' <summary>Runs the step on the dialog of type T.</summary>
-    Private Function Later(Of T As Form)(act As Action(Of T)) As Action(Of Form)
+    Private Function DialogStep(Of T As Form)(act As Action(Of T)) As Action(Of Form)
         Return Sub(f) act(CType(f, T))
     End Function
 
@@ -56,7 +56,7 @@ Public Class LicenceTests
     <Test>
     Public Sub ActivationWithAKeyIsRefusedAndStoresNothing()
         StartProgram()
-        OnDialog = Later(Of ClubRaffle.frmActivate)(
+        OnDialog = DialogStep(Of ClubRaffle.frmActivate)(
             Sub(a)
                 a.txtKey.Text = "ABCD-1234"
                 a.btnActivate.PerformClick()
@@ -89,7 +89,7 @@ Public Class LicenceTests
         Main.SponsorPanelTurnOn.PerformClick()
         Dim placeholder = Global.ClubRaffle.My.Resources.Resources.MissingImages.Size
         Assert.That(Global.ClubRaffle.My.MyProject.Forms.frmImagePanel.PictureBox1.Image.Size, [Is].EqualTo(placeholder))
-        OnDialog = Later(Of ClubRaffle.frmSponsorSettings)(
+        OnDialog = DialogStep(Of ClubRaffle.frmSponsorSettings)(
             Sub(s)
                 s.SponsorImagePath.Text = Own
                 s.AdvertisingPanelSave.PerformClick()
@@ -106,7 +106,7 @@ Public Class LicenceTests
         StartProgram(keepSettings:=True)
         Dim logo = Global.ClubRaffle.My.Resources.Resources.V3Logo.Size
         Assert.That(Global.ClubRaffle.My.MyProject.Forms.frmAnnimation.PictureBox1.Image.Size, [Is].EqualTo(logo))
-        OnDialog = Later(Of ClubRaffle.frmWelcomeSettings)(
+        OnDialog = DialogStep(Of ClubRaffle.frmWelcomeSettings)(
             Sub(s)
                 s.Image100perBtn.Checked = True
                 s.WelcomeSettingsSave.PerformClick()

@@ -75,10 +75,10 @@ Public Class RaffleTests
         StartDraw(Main.RunRaffle)
         Assert.That(WaitFor(Function() anim.FrameTimer.Enabled), [Is].True)
         ' Space goes down on the main window; its release reaches the pause dialog, which has the focus by then.
-        Dim key = Sub(c As Control, raise As String) c.GetType().GetMethod(raise, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.Space)})
-        key(Main, "OnKeyDown")
+        Dim press = Sub(c As Control, raise As String) c.GetType().GetMethod(raise, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.Space)})
+        press(Main, "OnKeyDown")
         Dim control = Application.OpenForms.OfType(Of ClubRaffle.frmControl).Single()
-        key(If(control.ActiveControl, control), "OnKeyUp")
+        press(If(control.ActiveControl, control), "OnKeyUp")
         Assert.That(control.Visible And Not control.Button2.Visible, [Is].True)
         Assert.That(WaitFor(Function() Not anim.FrameTimer.Enabled), [Is].True)
         Dim frame = Main.AnnimationSeq

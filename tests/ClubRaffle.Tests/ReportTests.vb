@@ -50,14 +50,14 @@ Public Class ReportTests
         Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         File.WriteAllText(folder & "/Notepad.Exe", "#!/bin/sh" & vbLf & "cat ""$(printf '%s' ""$*"" | tr '\\' /)"" > """ & folder & "/shown""" & vbLf)
         Process.Start("chmod", "+x """ & folder & "/Notepad.Exe""").WaitForExit()
-        Dim search = Environment.GetEnvironmentVariable("PATH")
-        Environment.SetEnvironmentVariable("PATH", folder & ":" & search)
+        Dim savedPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & savedPath)
         Try
             StartProgram()
             Main.LogFilesToolStripMenuItem.PerformClick()
             Assert.That(WaitFor(Function() File.Exists(folder & "/shown") AndAlso File.ReadAllText(folder & "/shown").Contains("Started at"), 5000), "the audit log was not shown")
         Finally
-            Environment.SetEnvironmentVariable("PATH", search)
+            Environment.SetEnvironmentVariable("PATH", savedPath)
         End Try
     End Sub
 
