@@ -162,9 +162,9 @@ Partial Public Class ClubRaffleMain
         Dim keepcounting As Boolean = True
 
 
-        For Each loopControl As Object In RaffleThemeMenu.DropDownItems
-            If TypeOf loopControl Is ToolStripMenuItem AndAlso loopControl.Checked Then
-                AnnimationTheme = loopControl.Text
+        For Each item As Object In RaffleThemeMenu.DropDownItems
+            If TypeOf item Is ToolStripMenuItem AndAlso item.Checked Then
+                AnnimationTheme = item.Text
                 localDirectory = My.Application.Info.DirectoryPath & "\Themes\" & AnnimationTheme & "\"
                 Dim picNum As Integer = 1
                 ' Frames are counted from 1.png upward, and counting stops at the first missing

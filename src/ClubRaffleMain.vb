@@ -55,8 +55,8 @@ Partial Public Class ClubRaffleMain
         localDirectory = My.Application.Info.DirectoryPath & "\Themes\"
         ' Directory.GetDirectories throws if the Themes folder is missing. Each remaining
         ' subfolder adds one item to each of the three theme menus.
-        For Each L_Themes As String In Directory.GetDirectories(localDirectory)
-            Dim xDirectory As New DirectoryInfo(L_Themes)
+        For Each themeFolder As String In Directory.GetDirectories(localDirectory)
+            Dim xDirectory As New DirectoryInfo(themeFolder)
             ' These two folders never get theme menu items.
             If xDirectory.Name = "Halloween" Or xDirectory.Name = "Rainbow" Then
                 Continue For

@@ -260,32 +260,32 @@ Public Class frmReverseSettings
         My.Settings.reverseReady(2) = "No"
         If btnTickets.Checked Then
             Dim _TotalRows As Decimal = NumberOfTicketSeq.Value
-            Dim _rw As Decimal = 1
-            While Not _rw > _TotalRows
+            Dim rw As Decimal = 1
+            While Not rw > _TotalRows
                 ' The search includes child controls, because the rows sit inside
                 ' TicketLayoutPanel within GroupTickets.
-                Dim _Colour() As Control = Me.Controls.Find("Colour" & _rw, True)
+                Dim _Colour() As Control = Me.Controls.Find("Colour" & rw, True)
                 If _Colour.Length > 0 Then
                     If TypeOf _Colour(0) Is ComboBox Then
                         d_Colour = CType(_Colour(0), ComboBox).Text
                     End If
                 End If
 
-                Dim _Prefix() As Control = Me.Controls.Find("Prefix" & _rw, True)
+                Dim _Prefix() As Control = Me.Controls.Find("Prefix" & rw, True)
                 If _Prefix.Length > 0 Then
                     If TypeOf _Prefix(0) Is MaskedTextBox Then
                         d_Prefix = CType(_Prefix(0), MaskedTextBox).Text
                     End If
                 End If
 
-                Dim _Start() As Control = Me.Controls.Find("Start" & _rw, True)
+                Dim _Start() As Control = Me.Controls.Find("Start" & rw, True)
                 If _Start.Length > 0 Then
                     If TypeOf _Start(0) Is NumericUpDown Then
                         d_Start = Convert.ToInt32(CType(_Start(0), NumericUpDown).Value)
                     End If
                 End If
 
-                Dim _End() As Control = Me.Controls.Find("End" & _rw, True)
+                Dim _End() As Control = Me.Controls.Find("End" & rw, True)
                 If _End.Length > 0 Then
                     If TypeOf _End(0) Is NumericUpDown Then
                         d_End = Convert.ToInt32(CType(_End(0), NumericUpDown).Value)
@@ -293,7 +293,7 @@ Public Class frmReverseSettings
                 End If
 
                 If d_Start > d_End Then 'check someone hasnt put the both the start & end the wrong way around.
-                    errMsg = "Your ticket sequence " & _rw & " is invalid as the start number is greater than your end number"
+                    errMsg = "Your ticket sequence " & rw & " is invalid as the start number is greater than your end number"
                     errMsgType = "Sequence Error"
                     ' Every faulty row overwrites errMsg, so the last such row is the one
                     ' reported.
@@ -316,12 +316,12 @@ Public Class frmReverseSettings
                         passedValidation = False
                         ' Pushes the row counter past any row count so the loop ends after this
                         ' row.
-                        _rw = 999
+                        rw = 999
 
                     End If
                 End If
 
-                _rw += 1
+                rw += 1
             End While
 
             frmProgress.Button1.Enabled = False
